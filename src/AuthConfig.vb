@@ -1,0 +1,4 @@
+Public Module AuthConfig
+    Public Sub RegisterOpenAuth()
+    End Sub
+End Module

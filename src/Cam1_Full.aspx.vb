@@ -1,0 +1,10 @@
+Public Class Cam1_Full
+    Inherits System.Web.UI.Page
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If Not Page.IsPostBack Then
+            CType(Master, SiteMaster).DeleteMemory()
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,59 @@
+Option Strict On
+Option Explicit On
+
+Partial Public Class Circuito_Value
+
+    '''<summary>
+    '''Control UpImg.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents UpImg As Global.System.Web.UI.UpdatePanel
+
+    '''<summary>
+    '''Control Cmd.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents Cmd As Global.System.Web.UI.WebControls.ImageButton
+
+    '''<summary>
+    '''Control CmdDel.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents CmdDel As Global.System.Web.UI.WebControls.ImageButton
+
+    '''<summary>
+    '''Control LblNombre.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents LblNombre As Global.System.Web.UI.WebControls.Literal
+
+    '''<summary>
+    '''Control UpValue.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents UpValue As Global.System.Web.UI.UpdatePanel
+
+    '''<summary>
+    '''Control LblValue.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents LblValue As Global.System.Web.UI.WebControls.Literal
+End Class

@@ -1,0 +1,98 @@
+Option Strict On
+Option Explicit On
+Imports System.Text
+Imports System.Web
+Imports System.Web.UI
+Imports ExControlLib
+Public Class Edit_Sleep
+    Inherits System.Web.UI.Page
+
+    Dim Zona As Integer
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If Inst.EstadoCuenta < 0 Then
+            Dim Ltext1 As String = "Su-cuenta-no-permite-AirZone."
+            Dim Ltext2 As String = "Para-poder-usar-amplie-su-licencia."
+            HttpContext.Current.Response.Redirect("~/Setting/Informacion.aspx?t1=" & Ltext1 & "&t2=" & Ltext2)
+            Return
+        End If
+
+        Dim ob As Object
+        If Not Page.IsPostBack Then
+            If TypeOf (Session("Usuario")) Is ClsUser Then
+                If CType(Session("Usuario"), ClsUser).Circuitos Then
+                    ob = Request.QueryString("Id")
+                    CargarZona(ob)
+                    UpdateControles()
+                Else
+                    HttpContext.Current.Response.Redirect("~/Control/Default.aspx")
+                End If
+            Else
+                HttpContext.Current.Response.Redirect("~/Default.aspx")
+            End If
+        Else
+            'Cargo Los Parametros Grabados en la ViewState
+            ob = ViewState("Zona")
+            CargarZona(ob)
+        End If
+    End Sub
+
+    Private Sub CargarZona(ob As Object)
+        If IsNothing(ob) Then
+            HttpContext.Current.Response.Redirect("~/AirZone/Default.aspx")
+            Return
+        Else
+            If IsNumeric(ob) Then
+                Zona = CType(ob, Integer)
+            Else
+                HttpContext.Current.Response.Redirect("~/AirZone/Default.aspx")
+            End If
+        End If
+    End Sub
+
+    Private Sub UpdateControles()
+
+        ViewState("Zona") = Zona
+        Dim valor As Integer = InstAirZone.Registros((Zona * 256))
+        Dim st2 As String = Convert.ToString(valor, 2).PadLeft(16, "0"c)
+        Dim Index As Integer = 0
+        If st2.Chars(9) = "1" Then Index = 1
+        If st2.Chars(8) = "1" Then Index += 2
+        DrpValor.SelectedIndex = Index
+
+    End Sub
+
+    Protected Sub CmdBack_Click(sender As Object, e As ImageClickEventArgs) Handles CmdBack.Click
+
+        HttpContext.Current.Response.Redirect("~/AirZone/Zona.aspx?Id=" & Zona.ToString)
+
+    End Sub
+
+    Private Sub CmdSave_Click(sender As Object, e As ImageClickEventArgs) Handles CmdSave.Click
+
+        Dim almaceno As Integer = Zona * 256
+        Dim intval As Integer = InstAirZone.Registros(almaceno)
+        Dim st2 As String = Convert.ToString(intval, 2).PadLeft(16, "0"c)
+        Dim sb As New StringBuilder(st2)
+
+        Select Case DrpValor.SelectedIndex
+            Case Is = 0
+                sb(9) = "0"c
+                sb(8) = "0"c
+            Case Is = 1
+                sb(9) = "1"c
+                sb(8) = "0"c
+            Case Is = 2
+                sb(9) = "0"c
+                sb(8) = "1"c
+            Case Is = 3
+                sb(9) = "1"c
+                sb(8) = "1"c
+        End Select
+
+        intval = Convert.ToInt32(sb.ToString, 2)
+        InstAirZone.WriteModbus(1, 6, almaceno, intval)
+
+        HttpContext.Current.Response.Redirect("~/AirZone/Zona.aspx?Id=" & Zona.ToString)
+    End Sub
+End Class

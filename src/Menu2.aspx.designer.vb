@@ -1,0 +1,33 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Public Class Menu2
+
+    '''<summary>
+    '''Control Link1.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents Link1 As Global.WebApp.ListLink
+
+    '''<summary>
+    '''Control Link2.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents Link2 As Global.WebApp.ListLink
+
+    '''<summary>
+    '''Control Link3.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents Link3 As Global.WebApp.ListLink
+End Class

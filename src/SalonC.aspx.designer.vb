@@ -1,0 +1,23 @@
+Option Strict On
+Option Explicit On
+
+Partial Public Class Example_Alarm
+
+    '''<summary>
+    '''Control LblText.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents LblText As Global.System.Web.UI.WebControls.Literal
+
+    '''<summary>
+    '''Control DrpEstados.
+    '''</summary>
+    '''<remarks>
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
+    '''</remarks>
+    Protected WithEvents DrpEstados As Global.System.Web.UI.WebControls.DropDownList
+End Class

@@ -1,0 +1,42 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Public Class SensorSelect
+
+    '''<summary>
+    '''Up control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents Up As Global.System.Web.UI.UpdatePanel
+
+    '''<summary>
+    '''CmdCheck control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents CmdCheck As Global.System.Web.UI.WebControls.ImageButton
+
+    '''<summary>
+    '''ImgTipo control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents ImgTipo As Global.System.Web.UI.WebControls.Image
+
+    '''<summary>
+    '''LblNombre control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents LblNombre As Global.System.Web.UI.WebControls.Literal
+End Class
