@@ -2,122 +2,104 @@ Option Strict On
 Option Explicit On
 
 
-Partial Public Class _Default6
+Partial Public Class _Default4
 
     '''<summary>
-    '''PanelControls control.
+    '''Control PlaceHolder1.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents PanelControls As Global.System.Web.UI.WebControls.Panel
+    Protected WithEvents PlaceHolder1 As Global.System.Web.UI.WebControls.PlaceHolder
 
     '''<summary>
-    '''UpEstado control.
+    '''Control BundleReference1.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents UpEstado As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents BundleReference1 As Global.Microsoft.AspNet.Web.Optimization.WebForms.BundleReference
 
     '''<summary>
-    '''ImgEstado control.
+    '''Control Form1.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents ImgEstado As Global.System.Web.UI.WebControls.Image
+    Protected WithEvents Form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 
     '''<summary>
-    '''UpEstado2 control.
+    '''Control ScriptManager1.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents UpEstado2 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents ScriptManager1 As Global.System.Web.UI.ScriptManager
 
     '''<summary>
-    '''LblEstado control.
+    '''Control A1.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents LblEstado As Global.System.Web.UI.WebControls.Literal
+    Protected WithEvents A1 As Global.System.Web.UI.HtmlControls.HtmlAnchor
 
     '''<summary>
-    '''UpVelocidad control.
+    '''Control ImgLogo.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents UpVelocidad As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents ImgLogo As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
-    '''ImgVelocidad control.
+    '''Control LblTexto.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents ImgVelocidad As Global.System.Web.UI.WebControls.Image
+    Protected WithEvents LblTexto As Global.System.Web.UI.WebControls.Literal
 
     '''<summary>
-    '''UpVelocidad2 control.
+    '''Control TxtName.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents UpVelocidad2 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents TxtName As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
-    '''LblVelocidad control.
+    '''Control TxtPass.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents LblVelocidad As Global.System.Web.UI.WebControls.Literal
+    Protected WithEvents TxtPass As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
-    '''AirZone control.
+    '''Control ChkRecordar.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents AirZone As Global.WebApp.AirZone
+    Protected WithEvents ChkRecordar As Global.System.Web.UI.WebControls.CheckBox
 
     '''<summary>
-    '''AirZone1 control.
+    '''Control CmdContinuar.
     '''</summary>
     '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
+    '''Campo generado automáticamente.
+    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
     '''</remarks>
-    Protected WithEvents AirZone1 As Global.WebApp.AirZone
-
-    '''<summary>
-    '''UpdatePanel1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents UpdatePanel1 As Global.System.Web.UI.UpdatePanel
-
-    '''<summary>
-    '''Timer1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Timer1 As Global.System.Web.UI.Timer
+    Protected WithEvents CmdContinuar As Global.System.Web.UI.WebControls.Button
 End Class

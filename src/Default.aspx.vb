@@ -1,80 +1,84 @@
+Imports System.IO
+Imports System.Web
 Imports ExControlLib
 
-Public Class _Default6
+Public Class _Default4
     Inherits System.Web.UI.Page
 
-    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-
-        If Inst.EstadoCuenta < 0 Then
-            Dim Titulo1 As String = "Su-cuenta-no-permite-AirZone."
-            Dim Titulo2 As String = "Para-poder-usar-amplie-su-licencia."
-            Response.Redirect("~/Setting/Informacion.aspx?t1=" & Titulo1 & "&t2=" & Titulo2)
+    Protected Sub Page_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        If Not New FileInfo("C:\Users\Public\Documents\log\kst.dat").Exists Then
+            LblTexto.Text = "CREAR USUARIO"
+            CmdContinuar.Text = "GUARDAR"
         Else
             If TypeOf Session("Usuario") Is ClsUser Then
-                Dim Us = CType(Session("Usuario"), ClsUser)
-                If Us.Circuitos = False Then
+                Response.Redirect("~/Control/Default.aspx")
+                Exit Sub
+            End If
+            If Not IsNothing(Request.Cookies("userInfo")) Then
+                Dim userName As String = Inst.Des(Request.Cookies("userInfo")("userName").ToString())
+                Dim key As String = Inst.Des(Request.Cookies("userInfo")("key").ToString())
+                If FindUser(userName, key) Then
                     Response.Redirect("~/Control/Default.aspx")
                 End If
-            Else
-                Response.Redirect("~/Default.aspx")
             End If
         End If
-        UpdateControles()
     End Sub
 
-    Public Sub UpdateControles()
-
-        Dim bytes = BitConverter.GetBytes(InstAirZone.Registros(0))
-
-        Dim Estado As String = ""
-        Dim Velocidad As String = ""
-        Select Case bytes(0)
-            Case 0
-                Estado = "Stop"
-                ImgEstado.ImageUrl = "~/Img/off.png"
-            Case 1
-
-            Case 2
-
-            Case 3
-                Estado = "Ventilacion"
-                ImgEstado.ImageUrl = "~/Img/ventiladoron.png"
-            Case 4
-
-            Case 5
-                Estado = "Calor"
-                ImgEstado.ImageUrl = "~/Img/calefaccionon.png"
-            Case 6
-                Estado = "Seco"
-                ImgEstado.ImageUrl = "~/Img/s_humedad.png"
-            Case 9
-                Estado = "Frio"
-                ImgEstado.ImageUrl = "~/Img/acondicionadoon.png"
-        End Select
-        Select Case bytes(1)
-            Case 0
-                Velocidad = "Automatico"
-                ImgVelocidad.ImageUrl = "~/Img/Auto.png"
-            Case 1
-                Velocidad = "Baja"
-                ImgVelocidad.ImageUrl = "~/Img/button-gray.png"
-            Case 2
-                Velocidad = "Media"
-                ImgVelocidad.ImageUrl = "~/Img/button-gray.png"
-            Case 3
-                Velocidad = "Alta"
-                ImgVelocidad.ImageUrl = "~/Img/button-gray.png"
-        End Select
-        If LblEstado.Text <> Estado Then
-            LblEstado.Text = Estado
-            UpEstado.Update()
-            UpEstado2.Update()
-        End If
-        If LblVelocidad.Text <> Velocidad Then
-            LblVelocidad.Text = Velocidad
-            UpVelocidad.Update()
-            UpVelocidad2.Update()
+    Protected Sub CmdContinuar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdContinuar.Click
+        If CmdContinuar.Text = "GUARDAR" Then
+            Dim u As New ClsUser
+            u.Nombre = TxtName.Text
+            u.key = TxtPass.Text
+            u.Funciones = True
+            u.AdminUsers = True
+            u.Alarmas = True
+            u.Circuitos = True
+            u.Comandos = True
+            u.Condicionados = True
+            u.Consignas = True
+            u.Credenciales = True
+            u.Escenas = True
+            u.Funciones = True
+            u.Horarios = True
+            u.Pantalla1 = True
+            u.Pantalla2 = True
+            u.Pantalla3 = True
+            u.Pantalla4 = True
+            u.Pantalla5 = True
+            u.Pantalla6 = True
+            u.Pantalla7 = True
+            u.Pantalla8 = True
+            u.Pantalla9 = True
+            u.Pantalla10 = True
+            Session("Usuario") = u
+            Inst.Usuarios.Add(u)
+            Inst.GuardarUsuarios()
+            Response.Redirect("~/Control/Default.aspx")
+        Else
+            If FindUser(TxtName.Text, TxtPass.Text) Then
+                If ChkRecordar.Checked Then
+                    Dim userInfo As New HttpCookie("userInfo")
+                    userInfo.Values("userName") = Inst.Enc(TxtName.Text)
+                    userInfo.Values("key") = Inst.Enc(TxtPass.Text)
+                    userInfo.Expires = Date.Now.AddDays(300)
+                    userInfo.HttpOnly = True
+                    userInfo.Secure = Request.IsSecureConnection
+                    Response.Cookies.Add(userInfo)
+                End If
+                Response.Redirect("~/Control/Default.aspx")
+            Else
+                TxtPass.Text = ""
+            End If
         End If
     End Sub
+    Private Function FindUser(ByVal name As String, ByVal pass As String) As Boolean
+        Dim us As ClsUser
+        If Inst.UserExist(name, pass, us) Then
+            Session("Usuario") = us
+            FindUser = True
+        Else
+            FindUser = False
+        End If
+    End Function
 
 End Class
