@@ -48,6 +48,20 @@ Partial Public Class Circuitos
         Next
     End Sub
 
+    Private Sub Page_Load(sender As Object, e As EventArgs)
+        If Not Page.IsPostBack Then
+            CType(Master, SiteMaster).DeleteMemory()
+            DrpCentrales.Items.Add("Todos")
+            For i As Integer = 0 To Inst.Centrales.Count - 1
+                DrpCentrales.Items.Add(Inst.Centrales(i).Nombre)
+            Next
+
+            If DrpCentrales.Items.Count <= 2 Then
+                DrpCentrales.Visible = False
+            End If
+        End If
+    End Sub
+
     Sub ComprobarTipo(con As Circuito)
         With Inst.Centrales(con.Central).Circuitos(con.Index)
             If .Visible = True Then
