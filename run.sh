@@ -19,14 +19,14 @@ stop() {
 
 start() {
   dotnet build "$ROOT/src/WebApp.vbproj" -nologo -v q
-  dotnet build "$ROOT/stubs/Kodi/Kodi.vbproj" -nologo -v q
+  dotnet build "$ROOT/stubs/Kodi/KodiStandIn.vbproj" -nologo -v q
   stop
   mkdir -p "$RUN/tmp" "$DATA"
   if ! (exec 3<>/dev/tcp/127.0.0.1/1883) 2>/dev/null; then
     mosquitto -p 1883 > "$RUN/mosquitto.log" 2>&1 & echo $! > "$RUN/mosquitto.pid"
   fi
   if ! (exec 3<>/dev/tcp/127.0.0.1/8080) 2>/dev/null; then
-    mono "$ROOT/stubs/Kodi/bin/KodiStandIn.exe" 8080 > "$RUN/kodi.log" 2>&1 & echo $! > "$RUN/kodi.pid"
+    mono "$ROOT/stubs/Kodi/bin/Debug/net48/KodiStandIn.exe" 8080 > "$RUN/kodi.log" 2>&1 & echo $! > "$RUN/kodi.pid"
   fi
   # The site's data files (users, event log, history) live under their Windows names in the data folder.
   (cd "$DATA" && exec fastcgi-mono-server4 /applications=/:"$ROOT/src/" /socket=tcp:127.0.0.1:$((PORT + 1000)) \

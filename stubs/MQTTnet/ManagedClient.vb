@@ -141,7 +141,11 @@ Namespace MQTTnet.ManagedClient
             Dim o As MqttClientOptions = _options.ClientOptions
             Dim client As New TcpClient()
             _client = client
-            If Not client.ConnectAsync(o.Server, o.Port).Wait(ConnectTimeout) Then Throw New IOException("Connecting to the broker timed out.")
+            Try
+                If Not client.ConnectAsync(o.Server, o.Port).Wait(ConnectTimeout) Then Throw New IOException("Connecting to the broker timed out.")
+            Catch ex As AggregateException
+                Throw ex.InnerException
+            End Try
             client.NoDelay = True
             _stream = client.GetStream()
 

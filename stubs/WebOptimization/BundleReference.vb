@@ -15,17 +15,12 @@ Namespace Microsoft.AspNet.Web.Optimization.WebForms
             If bundle Is Nothing Then Return
             For Each file As String In bundle.Files
                 For Each virtualPath As String In ExistingFiles(file)
-                    Dim url As String = VirtualPathUtility.ToAbsolute(virtualPath)
+                    Dim url As String = HttpUtility.HtmlAttributeEncode(VirtualPathUtility.ToAbsolute(virtualPath))
                     If virtualPath.EndsWith(".css", StringComparison.OrdinalIgnoreCase) Then
-                        writer.AddAttribute(HtmlTextWriterAttribute.Href, url)
-                        writer.AddAttribute(HtmlTextWriterAttribute.Rel, "stylesheet")
-                        writer.RenderBeginTag(HtmlTextWriterTag.Link)
+                        writer.WriteLine("<link href=""" & url & """ rel=""stylesheet"" />")
                     Else
-                        writer.AddAttribute(HtmlTextWriterAttribute.Src, url)
-                        writer.RenderBeginTag(HtmlTextWriterTag.Script)
+                        writer.WriteLine("<script src=""" & url & """></script>")
                     End If
-                    writer.RenderEndTag()
-                    writer.WriteLine()
                 Next
             Next
         End Sub
