@@ -148,7 +148,7 @@ Partial Public Class SiteMaster
                     Sens(1).Add(circuito)
                     Continue For
                 End If
-                If TypeOf ctrl Is Alarma Then
+                If TypeOf ctrl Is Alarmas Then
                     Dim circuito As Alarmas = DirectCast(ctrl, Alarmas)
                     AddHandler circuito.Click, AddressOf Alarma_Click
                     Alarm(1).Add(circuito)
