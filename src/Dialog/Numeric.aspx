@@ -1,0 +1,9 @@
+<%@ Page Title="Valor" Language="C#" MasterPageFile="~/SiteMaster.Master" AutoEventWireup="false" CodeBehind="Numeric.aspx.vb" Inherits="WebApp.Numeric" %>
+<asp:Content runat="server" ContentPlaceHolderID="MainContent">
+    <h2><asp:Literal ID="LblNombre" runat="server" /></h2>
+    <asp:TextBox ID="TxtValor" runat="server" />
+    <p>
+        <asp:ImageButton ID="CmdBack" runat="server" ImageUrl="~/Img/back.png" AlternateText="Volver" />
+        <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/save.png" AlternateText="Guardar" />
+    </p>
+</asp:Content>

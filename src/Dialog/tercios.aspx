@@ -1,0 +1,9 @@
+<%@ Page Title="Etapas" Language="C#" MasterPageFile="~/SiteMaster.Master" AutoEventWireup="false" CodeBehind="tercios.aspx.vb" Inherits="WebApp.tercios" %>
+<asp:Content runat="server" ContentPlaceHolderID="MainContent">
+    <h2><asp:Literal ID="LblNombre" runat="server" /></h2>
+    <asp:DropDownList ID="DrpValor" runat="server" />
+    <p>
+        <asp:ImageButton ID="CmdBack" runat="server" ImageUrl="~/Img/back.png" AlternateText="Volver" />
+        <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/save.png" AlternateText="Guardar" />
+    </p>
+</asp:Content>
