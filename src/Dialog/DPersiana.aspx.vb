@@ -91,7 +91,7 @@ Public Class DPersiana1
 
     Protected Sub CmdGuardarDirecto_Click(sender As Object, e As EventArgs) Handles CmdGuardarDirecto.Click
         If IsNumeric(TxtValor.Text) Then
-            Dim val As Byte = CType(TxtValor.Text, Integer)
+            Dim val As Integer = CType(TxtValor.Text, Integer)
             ' Only 0 to 99 are sent; other numbers leave the page as it is.
             If val >= 0 And val < 100 Then
                 SetCircuit(val)

@@ -142,6 +142,8 @@ Public Class DialogTests
             m = Mark()
             b.Post("TxtValor", "100", "CmdGuardarDirecto", "GUARDAR")
             Assert.Equal("/Dialog/DPersiana.aspx", b.Url.AbsolutePath)
+            b.Post("TxtValor", "300", "CmdGuardarDirecto", "GUARDAR")
+            Assert.Equal("/Dialog/DPersiana.aspx", b.Url.AbsolutePath)
             Assert.Equal("", Since(m))
             b.Post("TxtValor", "55", "CmdGuardarDirecto", "GUARDAR")
             Assert.Contains("Circuito Persiana Salon = 55", Since(m))
