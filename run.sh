@@ -23,13 +23,13 @@ start() {
   stop
   mkdir -p "$RUN/tmp" "$DATA"
   if ! (exec 3<>/dev/tcp/127.0.0.1/1883) 2>/dev/null; then
-    mosquitto -p 1883 > "$RUN/mosquitto.log" 2>&1 & echo $! > "$RUN/mosquitto.pid"
+    mosquitto -v -p 1883 > "$RUN/mosquitto.log" 2>&1 & echo $! > "$RUN/mosquitto.pid"
   fi
   if ! (exec 3<>/dev/tcp/127.0.0.1/8080) 2>/dev/null; then
     mono "$ROOT/stubs/Kodi/bin/Debug/net48/KodiStandIn.exe" 8080 > "$RUN/kodi.log" 2>&1 & echo $! > "$RUN/kodi.pid"
   fi
   # The site's data files (users, event log, history) live under their Windows names in the data folder.
-  (cd "$DATA" && exec fastcgi-mono-server4 /applications=/:"$ROOT/src/" /socket=tcp:127.0.0.1:$((PORT + 1000)) \
+  (cd "$DATA" && TMPDIR="$RUN/tmp" exec fastcgi-mono-server4 /applications=/:"$ROOT/src/" /socket=tcp:127.0.0.1:$((PORT + 1000)) \
     > "$RUN/fastcgi.log" 2>&1) & echo $! > "$RUN/fastcgi.pid"
   cat > "$RUN/nginx.conf" <<CONF
 pid $RUN/nginx.pid;

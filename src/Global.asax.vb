@@ -11,6 +11,7 @@ Public Class Global_asax
         ' The controller link is started once, at application start, before users are loaded.
         ExControlLib.Inst.IniCom()
         ExControlLib.Inst.CargarUsuarios()
+        zigbee2mqttBeta.Iniciar()
     End Sub
 
     Sub Application_BeginRequest(ByVal sender As Object, ByVal e As EventArgs)

@@ -11,7 +11,7 @@ Module Kodi
     Private Const ur As String = "http://" & ip & ":" & Port & "/jsonrpc"
 
     Public Function WhatPlaying() As String
-        Return GetResponse(ur & "?{""jsonrpc"": ""2.0"", ""method"": ""Player.GetActivePlayers"", ""id"": 1}")
+        Return GetResponse(ur & "?request={""jsonrpc"": ""2.0"", ""method"": ""Player.GetActivePlayers"", ""id"": 1}")
     End Function
 
     Public Function PlayPause() As Boolean

@@ -5,8 +5,8 @@ Imports MQTTnet.ManagedClient
 
 Module zigbee2mqttBeta
 
-    Dim MqttIp As String = "192.168.1.200" ' DIRECCION IP DEL SERVIDOR MQTT
-    Dim MqttPort As Integer = 200 ' PUERTO PARA EL SERVIDOR MQTT
+    Dim MqttIp As String = System.Configuration.ConfigurationManager.AppSettings("MqttHost") ' DIRECCION IP DEL SERVIDOR MQTT
+    Dim MqttPort As Integer = CInt(System.Configuration.ConfigurationManager.AppSettings("MqttPort")) ' PUERTO PARA EL SERVIDOR MQTT
 
     Dim factory As New MQTTnet.MqttFactory()
     Dim mqttClient As IManagedMqttClient = factory.CreateManagedMqttClient()
@@ -18,8 +18,8 @@ Module zigbee2mqttBeta
             ' A key absent from the latest message yields "0" rather than an error.
             If Valores.Contains(Ref) Then
                 Dim Ini As Integer = Valores.IndexOf(Ref) + Ref.Length + 2
-                Dim Lon As Integer = Valores.IndexOf(",", Ini) - Ini
-                Return Mid(Valores, Ini, Lon)
+                Dim Lon As Integer = Valores.IndexOfAny({","c, "}"c}, Ini) - Ini
+                Return Mid(Valores, Ini + 1, Lon)
             End If
             Return "0"
         End Function
