@@ -6,14 +6,6 @@ Public Class ControlTests
         Return Path.GetFileName(Browser.Attr(tag, "src"))
     End Function
 
-    ' A click that redirects to another helper's dialog: only the URL it lands on matters here.
-    Private Shared Sub ClickToDialog(b As Browser, suffix As String)
-        Try
-            b.ClickImage(suffix)
-        Catch ex As Exception
-        End Try
-    End Sub
-
     ' Today's event log of the library (one line per action it carried out).
     Private Shared Function EventLog() As String
         Dim f = Path.Combine(Browser.DataFolder, "C:\Users\Public\Documents\log\log " & Date.Today.ToString("dd-MM-yyyy") & ".txt")
@@ -73,7 +65,7 @@ Public Class ControlTests
     Public Sub ClickingAnOtherCircuitOpensTheDialogOfItsTypeAndKeepsItsValue()
         Dim b = Browser.LoggedIn()
         b.Open("/Control/Circuitos.aspx")
-        ClickToDialog(b, "Circuito3$Cmd")
+        b.ClickImage("Circuito3$Cmd")
         Assert.Equal("/Dialog/DPersiana.aspx?ct=0&id=2", b.Url.PathAndQuery)
         b.Open("/Control/Circuitos.aspx")
         Assert.Contains("Persiana Salon 40%", b.Text())
@@ -124,7 +116,7 @@ Public Class ControlTests
         Dim b = Browser.LoggedIn()
         b.Open("/Control/Consignas.aspx")
         Assert.Contains("Temperatura Dormitorio 22", b.Text())
-        ClickToDialog(b, "Consigna3$Cmd")
+        b.ClickImage("Consigna3$Cmd")
         Assert.Equal("/Dialog/EditConsigna.aspx?ct=1&id=0", b.Url.PathAndQuery)
     End Sub
 
@@ -152,7 +144,7 @@ Public Class ControlTests
         b.Open("/Control/Sensores.aspx")
         Assert.Contains("Inundacion", b.Text())
         Assert.Equal("on.png", Img(b, "Alarmas2$Cmd"))
-        ClickToDialog(b, "Alarmas2$Cmd")
+        b.ClickImage("Alarmas2$Cmd")
         Assert.Equal("/Dialog/Alarma.aspx?ct=0&id=1", b.Url.PathAndQuery)
     End Sub
 
