@@ -15,6 +15,41 @@ Public Class Horarios
         AddHandler Me.Init, AddressOf Horarios_Init
     End Sub
 
+    Private Sub Horarios_Init(sender As Object, e As EventArgs)
+        For Each Ctr As Control In Pan.Controls
+            If TypeOf Ctr Is CtrHorario Then
+                AddHandler CType(Ctr, CtrHorario).Click, AddressOf Horario_Click
+                CtrHorarios.Add(Ctr)
+            End If
+        Next
+        For Each Ctr As Control In PanDv.Controls
+            If TypeOf Ctr Is List Then
+                AddHandler CType(Ctr, List).Click, AddressOf Device_Click
+                CtrDevices.Add(Ctr)
+            End If
+        Next
+        AddHandler ListEdit.Click, AddressOf CmdEditHorario
+        AddHandler ListDelete.Click, AddressOf CmdDeleteHorario
+        AddHandler LstSelectCir.Click, AddressOf CmdAddCirHorario
+        AddHandler LstSelectCondicionado.Click, AddressOf CmdAddConHorario
+        AddHandler LstSelectEscena.Click, AddressOf CmdAddEscHorario
+        AddHandler LstSelectFunEsp.Click, AddressOf CmdAddFunHorario
+        ChkDias = {CrtCheck0, CrtCheck1, CrtCheck2, CrtCheck3, CrtCheck4, CrtCheck5, CrtCheck6, CrtCheck7, CrtCheck8}
+        If IsPostBack Then
+            Tabla = Session("HorariosData")
+        Else
+            Dim Master As SiteMaster = Page.Master
+            Byte.TryParse(Request.QueryString("Dia"), Dia)
+            Tabla = New ClsHorarios
+            DrpCentrales.Items.Add("Todos")
+            For Cont = 0 To Inst.Centrales.Count - 1
+                DrpCentrales.Items.Add(Inst.Centrales(Cont).Nombre)
+                Tabla.Horarios.AddRange(Master.ReadHorarios(CByte(Cont), Dia))
+            Next
+            ListaDispositivosCompleta()
+        End If
+    End Sub
+
     Private Sub Horarios_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Page.IsPostBack Then
             If Not IsNumeric(ViewState("NDia")) Then

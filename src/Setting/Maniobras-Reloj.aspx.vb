@@ -1174,6 +1174,40 @@ Partial Public Class Maniobras_Reloj
         RGBValue(30)
     End Sub
 
+    Private Sub Maniobras_Reloj_Init(sender As Object, e As EventArgs)
+        For Each Ctr As Control In Pan.Controls
+            If TypeOf Ctr Is CtrHorario Then
+                AddHandler CType(Ctr, CtrHorario).Click, AddressOf Horario_Click
+                CtrHorarios.Add(Ctr)
+            End If
+        Next Ctr
+        For Each Ctr As Control In PanDv.Controls
+            If TypeOf Ctr Is List Then
+                AddHandler CType(Ctr, List).Click, AddressOf Device_Click
+                CtrDevices.Add(Ctr)
+            End If
+        Next Ctr
+        AddHandler ListEdit.Click, AddressOf CmdEditHorario
+        AddHandler ListDelete.Click, AddressOf CmdDeleteHorario
+        AddHandler LstSelectCir.Click, AddressOf CmdAddCirHorario
+        AddHandler LstSelectCondicionado.Click, AddressOf CmdAddConHorario
+        AddHandler LstSelectEscena.Click, AddressOf CmdAddEscHorario
+        AddHandler LstSelectFunEsp.Click, AddressOf CmdAddFunHorario
+
+        If IsPostBack Then
+            Tabla = Session("HorariosData")
+            Exit Sub
+        End If
+        Dim Ms As SiteMaster = Master
+        Tabla = New ClsHorarios
+        DrpCentrales.Items.Add("Todos")
+        For j As Integer = 0 To Inst.Centrales.Count() - 1
+            DrpCentrales.Items.Add(Inst.Centrales(j).Nombre)
+            Tabla.Horarios.AddRange(Ms.ReadEventosHorarios(j))
+        Next j
+        ListaDispositivosCompleta()
+    End Sub
+
     Private Sub Maniobras_Reloj_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Dim Usr As ClsUser = TryCast(Session("Usuario"), ClsUser)
