@@ -142,10 +142,7 @@ Public Class FrmGrafico
                                             CntAdd.Add(N)
                                             Chart1.Series.Add(N)
 
-                                            ' Chart type comes from the selector at the position
-                                            ' where the sensor is first met in the files, not its
-                                            ' position in Ss.
-                                            Chart1.Series(N).ChartType = GrView(CntAdd.Count - 1).TipoGrafico
+                                            Chart1.Series(N).ChartType = GrView(Ss.IndexOf(N)).TipoGrafico
 
                                             Chart1.Series(N).YValueType = ChartValueType.Double
                                             ' A single-day range plots time of day; longer ranges

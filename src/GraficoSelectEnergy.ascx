@@ -1,0 +1,15 @@
+<%@ Control Language="C#" AutoEventWireup="false" CodeBehind="GraficoSelectEnergy.ascx.vb" Inherits="WebApp.GraficoSelectEnergy" %>
+<div><asp:CheckBox ID="ChkEnabled" runat="server" AutoPostBack="true" /> <asp:Literal ID="Lbl" runat="server" />
+    <asp:DropDownList ID="DrpGrafico" runat="server">
+        <asp:ListItem>Spline</asp:ListItem>
+        <asp:ListItem>FastLine</asp:ListItem>
+        <asp:ListItem>Column</asp:ListItem>
+        <asp:ListItem>BoxPlot</asp:ListItem>
+        <asp:ListItem>Bubble</asp:ListItem>
+        <asp:ListItem>Candlestick</asp:ListItem>
+        <asp:ListItem>Stock</asp:ListItem>
+        <asp:ListItem>StackedArea</asp:ListItem>
+        <asp:ListItem>StackedArea100</asp:ListItem>
+        <asp:ListItem>StepLine</asp:ListItem>
+    </asp:DropDownList>
+</div>
