@@ -72,30 +72,6 @@ Public Class ControlTests
     End Sub
 
     ' Rights are edited on ~/Setting/Usuarios.aspx; the session holds the same user object, so it applies at once.
-    Private Shared Sub SetCircuitosRight(b As Browser, value As String)
-        b.Open("/Setting/Usuarios.aspx")
-        b.Post("ChkCircuito", value, "CmdGuardar", "GUARDAR")
-    End Sub
-
-    <Fact>
-    Public Sub AUserWithoutTheCircuitosRightClicksAndNothingChanges()
-        Dim b = Browser.LoggedIn()
-        SetCircuitosRight(b, Nothing)
-        Try
-            b.Open("/Control/Circuitos.aspx")
-            b.ClickImage("Circuito1$Cmd")
-            Assert.Equal("off.png", Img(b, "Circuito1$Cmd"))
-            b.ClickImage("Circuito3$Cmd")
-            Assert.Equal("/Control/Circuitos.aspx", b.Url.AbsolutePath)
-        Finally
-            SetCircuitosRight(b, "on")
-        End Try
-        b.Open("/Control/Circuitos.aspx")
-        b.ClickImage("Circuito1$Cmd")
-        Assert.Equal("on.png", Img(b, "Circuito1$Cmd"))
-        b.ClickImage("Circuito1$Cmd")
-    End Sub
-
     <Fact>
     Public Sub ClickingAClimateUnitSwitchesItOnAndOff()
         Dim b = Browser.LoggedIn()

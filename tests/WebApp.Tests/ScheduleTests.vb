@@ -242,4 +242,21 @@ Public Class ScheduleTests
         b.Open("/Setting/Dia_Especial.aspx?Dia=2")
         Assert.DoesNotContain(day, b.Text())
     End Sub
+    <Fact>
+    Public Sub AUserWithoutTheHorariosRightIsSentHome()
+        Dim b = Browser.LoggedIn()
+        b.Open("/Setting/Usuarios.aspx")
+        b.Post("ChkHorarios", Nothing, "CmdSave.x", "5", "CmdSave.y", "5")
+        Try
+            For Each page In {"Menu-Horarios.aspx", "Horarios.aspx?Dia=0", "Dia_Especial.aspx?Dia=1", "EnableHorarios.aspx", "Data_Time.aspx"}
+                b.Open("/Setting/" & page)
+                Assert.Equal("/Control/Default.aspx", b.Url.AbsolutePath)
+            Next
+        Finally
+            b.Open("/Setting/Usuarios.aspx")
+            b.Post("ChkHorarios", "on", "CmdSave.x", "5", "CmdSave.y", "5")
+        End Try
+        b.Open("/Setting/Menu-Horarios.aspx")
+        Assert.Equal("/Setting/Menu-Horarios.aspx", b.Url.AbsolutePath)
+    End Sub
 End Class
