@@ -101,6 +101,33 @@ Public Class Browser
         Return Regex.Replace(WebUtility.HtmlDecode(Regex.Replace(Html, "<[^>]+>", " ")), "\s+", " ")
     End Function
 
+    ' The <input> tag whose name is this ID or ends with "$" + ID; its value; its image; the selected option of a list.
+    Public Function Input(id As String) As String
+        Return Regex.Match(Html, "<input[^>]*name=""([^""]*\$)?" & Regex.Escape(id) & """[^>]*>").Value
+    End Function
+
+    Public Function ValueOf(id As String) As String
+        Return Attr(Input(id), "value")
+    End Function
+
+    Public Function ImageOf(id As String) As String
+        Return Path.GetFileName(Attr(Input(id), "src"))
+    End Function
+
+    Public Function Selected(id As String) As String
+        Dim list = Regex.Match(Html, "<select[^>]*name=""([^""]*\$)?" & Regex.Escape(id) & """.*?</select>", RegexOptions.Singleline).Value
+        Return Attr(Regex.Match(list, "<option[^>]*selected[^>]*>").Value, "value")
+    End Function
+
+    ' The event log of that day, which the controllers' library writes in the server's data folder.
+    Public Shared Function LogFile(day As Date) As String
+        Return Path.Combine(DataFolder, "C:\Users\Public\Documents\log\log " & day.ToString("dd-MM-yyyy") & ".txt")
+    End Function
+
+    Public Shared Function TodayLog() As String
+        Return If(File.Exists(LogFile(Date.Today)), File.ReadAllText(LogFile(Date.Today)), "")
+    End Function
+
     Public Shared Function Attr(tag As String, name As String) As String
         Dim m = Regex.Match(tag, "\s" & name & "=""([^""]*)""", RegexOptions.IgnoreCase)
         Return If(m.Success, WebUtility.HtmlDecode(m.Groups(1).Value), Nothing)

@@ -1,22 +1,10 @@
 ' The ~/Control/ lists: tiles of every controller, filters, and clicks handed to the master's click handlers.
 Public Class ControlTests
-    ' The image shown by the tile's image button whose name ends with this suffix (e.g. "Circuito1$Cmd").
-    Private Shared Function Img(b As Browser, suffix As String) As String
-        Dim tag = Regex.Match(b.Html, "<input[^>]*name=""[^""]*\$" & Regex.Escape(suffix) & """[^>]*>").Value
-        Return Path.GetFileName(Browser.Attr(tag, "src"))
-    End Function
-
-    ' Today's event log of the library (one line per action it carried out).
-    Private Shared Function EventLog() As String
-        Dim f = Path.Combine(Browser.DataFolder, "C:\Users\Public\Documents\log\log " & Date.Today.ToString("dd-MM-yyyy") & ".txt")
-        Return If(File.Exists(f), File.ReadAllText(f), "")
-    End Function
-
     ' Value of circuit <name> of controller 0, read and written through ~/SalonC_Circuitos.aspx.
     Private Shared Function CircuitValue(b As Browser, name As String) As String
         b.Open("/SalonC_Circuitos.aspx")
         b.Choose("DrpCircuitos", name)
-        Return Browser.Attr(Regex.Match(b.Html, "<input[^>]*name=""[^""]*TxtValor""[^>]*>").Value, "value")
+        Return b.ValueOf("TxtValor")
     End Function
 
     Private Shared Sub SetCircuitValue(b As Browser, name As String, value As String)
@@ -48,17 +36,17 @@ Public Class ControlTests
     Public Sub ClickingADigitalCircuitSwitchesItAndTheListKeepsTheNewState()
         Dim b = Browser.LoggedIn()
         b.Open("/Control/Circuitos.aspx")
-        Assert.Equal("off.png", Img(b, "Circuito1$Cmd"))
+        Assert.Equal("off.png", b.ImageOf("Circuito1$Cmd"))
         b.ClickImage("Circuito1$Cmd")
         Try
-            Assert.Equal("on.png", Img(b, "Circuito1$Cmd"))
+            Assert.Equal("on.png", b.ImageOf("Circuito1$Cmd"))
             b.Open("/Control/Circuitos.aspx")
-            Assert.Equal("on.png", Img(b, "Circuito1$Cmd"))
+            Assert.Equal("on.png", b.ImageOf("Circuito1$Cmd"))
         Finally
             b.Open("/Control/Circuitos.aspx")
             b.ClickImage("Circuito1$Cmd")
         End Try
-        Assert.Equal("off.png", Img(b, "Circuito1$Cmd"))
+        Assert.Equal("off.png", b.ImageOf("Circuito1$Cmd"))
     End Sub
 
     <Fact>
@@ -76,15 +64,15 @@ Public Class ControlTests
     Public Sub ClickingAClimateUnitSwitchesItOnAndOff()
         Dim b = Browser.LoggedIn()
         b.Open("/Control/Codicionados.aspx")
-        Assert.Equal("off.png", Img(b, "Condicionado1$Cmd"))
-        Assert.Equal("on.png", Img(b, "Condicionado2$Cmd"))
+        Assert.Equal("off.png", b.ImageOf("Condicionado1$Cmd"))
+        Assert.Equal("on.png", b.ImageOf("Condicionado2$Cmd"))
         b.ClickImage("Condicionado1$Cmd")
         Try
-            Assert.Equal("on.png", Img(b, "Condicionado1$Cmd"))
+            Assert.Equal("on.png", b.ImageOf("Condicionado1$Cmd"))
         Finally
             b.ClickImage("Condicionado1$Cmd")
         End Try
-        Assert.Equal("off.png", Img(b, "Condicionado1$Cmd"))
+        Assert.Equal("off.png", b.ImageOf("Condicionado1$Cmd"))
     End Sub
 
     <Fact>
@@ -119,7 +107,7 @@ Public Class ControlTests
         Dim b = Browser.LoggedIn()
         b.Open("/Control/Sensores.aspx")
         Assert.Contains("Inundacion", b.Text())
-        Assert.Equal("on.png", Img(b, "Alarmas2$Cmd"))
+        Assert.Equal("on.png", b.ImageOf("Alarmas2$Cmd"))
         b.ClickImage("Alarmas2$Cmd")
         Assert.Equal("/Dialog/Alarma.aspx?ct=0&id=1", b.Url.PathAndQuery)
     End Sub
@@ -133,10 +121,10 @@ Public Class ControlTests
             b.Open("/Control/Escenas.aspx")
             Assert.Contains("Dormir", b.Text())
             b.ClickImage("Escena1$CmdSelect")
-            Assert.Contains("Escena Cine", EventLog())
+            Assert.Contains("Escena Cine", Browser.TodayLog())
             b.Open("/Control/Circuitos.aspx")
-            Assert.Equal("off.png", Img(b, "Circuito1$Cmd"))
-            Assert.Equal("off.png", Img(b, "Circuito2$Cmd"))
+            Assert.Equal("off.png", b.ImageOf("Circuito1$Cmd"))
+            Assert.Equal("off.png", b.ImageOf("Circuito2$Cmd"))
             Assert.Contains("Persiana Salon 0%", b.Text())
             Assert.Contains("Toldo Terraza " & before(3) & "%", b.Text())
             Assert.Contains("Tira LED Salon Programa 5", b.Text())
@@ -153,9 +141,9 @@ Public Class ControlTests
         b.Open("/Control/Comandos.aspx")
         Assert.Contains("Reiniciar Router", b.Text())
         b.ClickImage("Escena3$CmdSelect")
-        Assert.EndsWith("Comando Reiniciar Router", EventLog().TrimEnd())
+        Assert.EndsWith("Comando Reiniciar Router", Browser.TodayLog().TrimEnd())
         b.Open("/Control/UserFuncion.aspx")
         b.ClickImage("Escena2$CmdSelect")
-        Assert.EndsWith("Funcion Modo Vacaciones", EventLog().TrimEnd())
+        Assert.EndsWith("Funcion Modo Vacaciones", Browser.TodayLog().TrimEnd())
     End Sub
 End Class

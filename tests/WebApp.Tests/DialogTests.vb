@@ -19,32 +19,12 @@ Public Class DialogTests
         b.Post(pairs.Concat({button & ".x", "5", button & ".y", "5"}).ToArray())
     End Sub
 
-    Private Shared Function Value(b As Browser, id As String) As String
-        Return Browser.Attr(Regex.Match(b.Html, "<input[^>]*name=""[^""]*\$" & id & """[^>]*>").Value, "value")
-    End Function
-
-    Private Shared Function Selected(b As Browser, id As String) As String
-        Dim list = Regex.Match(b.Html, "<select[^>]*name=""[^""]*\$" & id & """.*?</select>", RegexOptions.Singleline).Value
-        Return Browser.Attr(Regex.Match(list, "<option[^>]*selected[^>]*>").Value, "value")
-    End Function
-
-    Private Shared Function Img(b As Browser, suffix As String) As String
-        Dim tag = Regex.Match(b.Html, "<input[^>]*name=""[^""]*\$" & Regex.Escape(suffix) & """[^>]*>").Value
-        Return Path.GetFileName(Browser.Attr(tag, "src"))
-    End Function
-
-    ' Today's event log of the library: Mark() is its length now, Since(mark) what was logged after it.
-    Private Shared Function EventLog() As String
-        Dim f = Path.Combine(Browser.DataFolder, "C:\Users\Public\Documents\log\log " & Date.Today.ToString("dd-MM-yyyy") & ".txt")
-        Return If(File.Exists(f), File.ReadAllText(f), "")
-    End Function
-
     Private Shared Function Mark() As Integer
-        Return EventLog().Length
+        Return Browser.TodayLog().Length
     End Function
 
     Private Shared Function Since(m As Integer) As String
-        Return EventLog().Substring(m)
+        Return Browser.TodayLog().Substring(m)
     End Function
 
     <Fact>
@@ -53,11 +33,11 @@ Public Class DialogTests
         Try
             Circuit(b, 8)
             Assert.Equal("/Dialog/Numeric.aspx", b.Url.AbsolutePath)
-            Assert.Equal("21,5 ºC", Value(b, "TxtValor"))
+            Assert.Equal("21,5 ºC", b.ValueOf("TxtValor"))
             Dim m = Mark()
             ClickImage(b, "CmdSave", "TxtValor", "40")
             Assert.Equal("/Dialog/Numeric.aspx", b.Url.AbsolutePath)
-            Assert.Equal("21,5 ºC", Value(b, "TxtValor"))
+            Assert.Equal("21,5 ºC", b.ValueOf("TxtValor"))
             ClickImage(b, "CmdSave", "TxtValor", "abc")
             Assert.Equal("/Dialog/Numeric.aspx", b.Url.AbsolutePath)
             Assert.Equal("", Since(m))
@@ -78,7 +58,7 @@ Public Class DialogTests
             Circuit(b, 9)
             ClickImage(b, "CmdSave", "TxtValor", "-20")
             Circuit(b, 15)
-            Assert.Equal("1200", Value(b, "TxtValor"))
+            Assert.Equal("1200", b.ValueOf("TxtValor"))
             ClickImage(b, "CmdSave", "TxtValor", "1500")
             Assert.Contains("Circuito Congelador = 20", Since(m))
             Assert.Contains("Circuito Caudal Riego = 150", Since(m))
@@ -100,7 +80,7 @@ Public Class DialogTests
             ClickImage(b, "CmdUp")
             Assert.Contains("Circuito Toldo Terraza = 100", Since(m))
             Circuit(b, 4)
-            Assert.Equal("0", Value(b, "TxtValue"))
+            Assert.Equal("0", b.ValueOf("TxtValue"))
             m = Mark()
             ClickImage(b, "CmdDown")
             Assert.Contains("Circuito Toldo Terraza = 0", Since(m))
@@ -108,7 +88,7 @@ Public Class DialogTests
             ClickImage(b, "CmdSave", "TxtValue", "70")
             Assert.Contains("Circuito Toldo Terraza = 30", Since(m))
             Circuit(b, 4)
-            Assert.Equal("70", Value(b, "TxtValue"))
+            Assert.Equal("70", b.ValueOf("TxtValue"))
         Finally
             Circuit(b, 4)
             ClickImage(b, "CmdDown")
@@ -121,8 +101,8 @@ Public Class DialogTests
         Try
             Circuit(b, 3)
             Assert.Equal("/Dialog/DPersiana.aspx", b.Url.AbsolutePath)
-            Assert.Equal("60", Value(b, "TxtValue"))
-            Assert.Equal("40", Value(b, "TxtValor"))
+            Assert.Equal("60", b.ValueOf("TxtValue"))
+            Assert.Equal("40", b.ValueOf("TxtValor"))
             Dim m = Mark()
             b.Click("CmdUp2")
             Assert.Contains("Circuito Persiana Salon = 100", Since(m))
@@ -187,11 +167,11 @@ Public Class DialogTests
             Assert.Contains("ACTIVAR 2/2", b.Html)
             Assert.DoesNotContain("ACTIVAR 3", b.Html)
             Circuit(b, 6)
-            Assert.Equal("DESACTIVAR", Selected(b, "DrpValor"))
+            Assert.Equal("DESACTIVAR", b.Selected("DrpValor"))
             ClickImage(b, "CmdSave", "DrpValor", "ACTIVAR 2/3")
             Assert.Contains("Circuito Calefaccion Suelo = 2", Since(m))
             Circuit(b, 6)
-            Assert.Equal("ACTIVAR 2/3", Selected(b, "DrpValor"))
+            Assert.Equal("ACTIVAR 2/3", b.Selected("DrpValor"))
         Finally
             Circuit(b, 6)
             ClickImage(b, "CmdSave", "DrpValor", "DESACTIVAR")
@@ -204,13 +184,13 @@ Public Class DialogTests
         Try
             Tile(b, "/Control/Consignas.aspx", "Consigna1$Cmd")
             Assert.Equal("/Dialog/EditConsigna.aspx", b.Url.AbsolutePath)
-            Assert.Equal("21", Value(b, "TxtValor"))
+            Assert.Equal("21", b.ValueOf("TxtValor"))
             Dim m = Mark()
             ClickImage(b, "CmdSave", "TxtValor", "31")
             ClickImage(b, "CmdSave", "TxtValor", "14")
             Assert.Equal("/Dialog/EditConsigna.aspx", b.Url.AbsolutePath)
             ClickImage(b, "CmdSave", "TxtValor", "abc")
-            Assert.Equal("21", Value(b, "TxtValor"))
+            Assert.Equal("21", b.ValueOf("TxtValor"))
             Assert.Equal("", Since(m))
             ClickImage(b, "CmdSave", "TxtValor", "30")
             Assert.Equal("/Control/Consignas.aspx", b.Url.AbsolutePath)
@@ -227,14 +207,14 @@ Public Class DialogTests
         Try
             Tile(b, "/Control/Sensores.aspx", "Alarmas1$Cmd")
             Assert.Equal("/Dialog/Alarma.aspx", b.Url.AbsolutePath)
-            Assert.Equal("1", Selected(b, "DrpValor"))
+            Assert.Equal("1", b.Selected("DrpValor"))
             ClickImage(b, "CmdSave", "DrpValor", "2")
             Assert.Equal("/Control/Sensores.aspx", b.Url.AbsolutePath)
-            Assert.Equal("on.png", Img(b, "Alarmas1$Cmd"))
+            Assert.Equal("on.png", b.ImageOf("Alarmas1$Cmd"))
             b.ClickImage("Alarmas1$Cmd")
-            Assert.Equal("2", Selected(b, "DrpValor"))
+            Assert.Equal("2", b.Selected("DrpValor"))
             ClickImage(b, "CmdSave", "DrpValor", "1")
-            Assert.Equal("off.png", Img(b, "Alarmas1$Cmd"))
+            Assert.Equal("off.png", b.ImageOf("Alarmas1$Cmd"))
         Finally
             Tile(b, "/Control/Sensores.aspx", "Alarmas1$Cmd")
             ClickImage(b, "CmdSave", "DrpValor", "1")

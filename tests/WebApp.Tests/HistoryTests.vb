@@ -1,9 +1,5 @@
 ' Event log (~/Eventos/) and history graphs (~/Graficos/): the tests write the logger's files into the data folder.
 Public Class HistoryTests
-    Private Shared Function LogFile(d As Date) As String
-        Return Path.Combine(Browser.DataFolder, "C:\Users\Public\Documents\log\log " & d.ToString("dd-MM-yyyy") & ".txt")
-    End Function
-
     Private Shared Sub WriteHistory(name As String, xml As String)
         File.WriteAllText(Path.Combine(Browser.DataFolder, "C:\inetpub\wwwroot\historicos\" & name & ".xml"), xml)
     End Sub
@@ -31,17 +27,17 @@ Public Class HistoryTests
     <Fact>
     Public Sub TodaysLogShowsItsLinesAndTheTimerRefreshesThem()
         Dim b = Browser.LoggedIn()
-        File.AppendAllText(LogFile(Date.Today), Stamp(Date.Today, "07:00:00 Prueba uno") & vbCrLf & Stamp(Date.Today, "07:01:00 Prueba dos") & vbCrLf)
+        File.AppendAllText(Browser.LogFile(Date.Today), Stamp(Date.Today, "07:00:00 Prueba uno") & vbCrLf & Stamp(Date.Today, "07:01:00 Prueba dos") & vbCrLf)
         b.Open("/Eventos/Default.aspx")
         Assert.Contains("07:00:00 Prueba uno</br>" & Stamp(Date.Today, "07:01:00 Prueba dos</br>"), b.Html)
-        File.AppendAllText(LogFile(Date.Today), Stamp(Date.Today, "07:02:00 Prueba tres") & vbCrLf)
+        File.AppendAllText(Browser.LogFile(Date.Today), Stamp(Date.Today, "07:02:00 Prueba tres") & vbCrLf)
         PostBack(b, "Timer1", "")
         Assert.Contains("07:02:00 Prueba tres</br>", b.Html)
     End Sub
 
     <Fact>
     Public Sub BuscarFechaShowsTheTypedDayIgnoresANonDateAndShowsNothingForADayWithoutLog()
-        File.WriteAllText(LogFile(#2/13/2020#), "13/02/2020 09:00:00 Circuito Luz Salon = 1" & vbCrLf & "13/02/2020 09:05:00 Escena Cine" & vbCrLf)
+        File.WriteAllText(Browser.LogFile(#2/13/2020#), "13/02/2020 09:00:00 Circuito Luz Salon = 1" & vbCrLf & "13/02/2020 09:05:00 Escena Cine" & vbCrLf)
         Dim b = Browser.LoggedIn()
         b.Open("/Eventos/BuscarFecha.aspx")
         b.Post("TxtDate", "13/02/2020", "CmdBuscar", "Buscar")
@@ -55,7 +51,7 @@ Public Class HistoryTests
 
     <Fact>
     Public Sub BuscarPirAndFiltroShowOnlyTheLinesHoldingTheirText()
-        File.WriteAllText(LogFile(#2/15/2020#), "15/02/2020 08:00:00 Pir Pasillo" & vbCrLf & "15/02/2020 08:01:00 Circuito Luz Cocina = 1" & vbCrLf &
+        File.WriteAllText(Browser.LogFile(#2/15/2020#), "15/02/2020 08:00:00 Pir Pasillo" & vbCrLf & "15/02/2020 08:01:00 Circuito Luz Cocina = 1" & vbCrLf &
                           "15/02/2020 08:02:00 Sensor pir Jardin" & vbCrLf & "15/02/2020 08:03:00 Pir Garaje" & vbCrLf)
         Dim b = Browser.LoggedIn()
         b.Open("/Eventos/BuscarPir.aspx")

@@ -191,7 +191,7 @@ Public Class ScheduleTests
     <Fact>
     Public Sub UntickedDeviceStaysUnticked()
         Dim b = Browser.LoggedIn()
-        Dim image = Function() Regex.Match(b.Html, "<input[^>]*\$CrtCheck\$Cmd""[^>]*>").Value
+        Dim image = Function() b.Input("CrtCheck$Cmd")
         b.Open("/Setting/EnableHorarios.aspx")
         Assert.Contains("Luz Salon", b.Text())
         Assert.Contains("CheckOn.png", image())

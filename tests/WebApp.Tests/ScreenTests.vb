@@ -1,28 +1,14 @@
 ' Custom screens (Pan1..Pan10), link menus and the small example pages (issue 5).
 Public Class ScreenTests
-    ' The day's event log the library writes each action to.
-    Private Shared Function LogFile() As String
-        Return Path.Combine(Browser.DataFolder, "C:\Users\Public\Documents\log\log " & Date.Now.ToString("dd-MM-yyyy") & ".txt")
-    End Function
-
     ' The log lines an action wrote.
     Private Shared Function LogOf(action As Action) As String
-        Dim before = If(File.Exists(LogFile()), File.ReadAllText(LogFile()).Length, 0)
+        Dim before = If(File.Exists(Browser.LogFile(Date.Now)), File.ReadAllText(Browser.LogFile(Date.Now)).Length, 0)
         action()
-        Return If(File.Exists(LogFile()), File.ReadAllText(LogFile()).Substring(before), "")
+        Return If(File.Exists(Browser.LogFile(Date.Now)), File.ReadAllText(Browser.LogFile(Date.Now)).Substring(before), "")
     End Function
 
     Private Shared Function Tag(b As Browser, pattern As String) As String
         Return Regex.Match(b.Html, pattern).Value
-    End Function
-
-    Private Shared Function TextBoxValue(b As Browser, id As String) As String
-        Return Browser.Attr(Tag(b, "<input[^>]*name=""[^""]*\$" & id & """[^>]*>"), "value")
-    End Function
-
-    Private Shared Function Selected(b As Browser, id As String) As String
-        Dim list = Regex.Match(b.Html, "<select[^>]*\$" & id & """.*?</select>", RegexOptions.Singleline).Value
-        Return Browser.Attr(Regex.Match(list, "<option[^>]*selected[^>]*>").Value, "value")
     End Function
 
     ' Puts a circuit of controller 0 back to a value through SalonC_Circuitos.
@@ -150,12 +136,12 @@ Public Class ScreenTests
         Dim b = Browser.LoggedIn()
         b.Open("/SalonC_Circuitos.aspx")
         b.Choose("DrpCircuitos", "Nivel Deposito")
-        Assert.Equal("50", TextBoxValue(b, "TxtValor"))
+        Assert.Equal("50", b.ValueOf("TxtValor"))
         Try
             Assert.Contains("Circuito Nivel Deposito = 77", LogOf(Sub() b.Post("TxtValor", "77", "CmdGuardar", "Guardar")))
-            Assert.Equal("77", TextBoxValue(b, "TxtValor"))
+            Assert.Equal("77", b.ValueOf("TxtValor"))
             Assert.Equal("", LogOf(Sub() b.Post("TxtValor", "setenta", "CmdGuardar", "Guardar")))
-            Assert.Equal("77", TextBoxValue(b, "TxtValor"))
+            Assert.Equal("77", b.ValueOf("TxtValor"))
         Finally
             SetCircuit("Nivel Deposito", 50)
         End Try
@@ -166,16 +152,16 @@ Public Class ScreenTests
         Dim b = Browser.LoggedIn()
         b.Open("/SalonC_Condicionados.aspx")
         b.Choose("DrpCircuitos", "Clima Cocina")
-        Assert.Equal("On", Selected(b, "DrpValor"))
+        Assert.Equal("On", b.Selected("DrpValor"))
         b.Choose("DrpCircuitos", "Clima Salon")
-        Assert.Equal("Off", Selected(b, "DrpValor"))
+        Assert.Equal("Off", b.Selected("DrpValor"))
         Try
             Assert.Contains("Condicionado Clima Salon = 1", LogOf(Sub() b.Post("DrpValor", "On", "CmdGuardar", "Guardar")))
-            Assert.Equal("On", Selected(b, "DrpValor"))
+            Assert.Equal("On", b.Selected("DrpValor"))
         Finally
             b.Post("DrpValor", "Off", "CmdGuardar", "Guardar")
         End Try
-        Assert.Equal("Off", Selected(b, "DrpValor"))
+        Assert.Equal("Off", b.Selected("DrpValor"))
     End Sub
 
     <Fact>

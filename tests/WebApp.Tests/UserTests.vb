@@ -6,12 +6,8 @@ Public Class UserTests
         Return b
     End Function
 
-    Private Shared Function Tag(b As Browser, id As String) As String
-        Return Regex.Match(b.Html, "<input[^>]*name=""[^""]*\$" & Regex.Escape(id) & """[^>]*>").Value
-    End Function
-
     Private Shared Function IsChecked(b As Browser, id As String) As Boolean
-        Return Regex.IsMatch(Tag(b, id), "\schecked")
+        Return Regex.IsMatch(b.Input(id), "\schecked")
     End Function
 
     ' Saves the first user's rights in Usuarios with one box set (Nothing = unticked).
@@ -26,7 +22,7 @@ Public Class UserTests
         Dim b = Browser.LoggedIn()
         Try
             b.Open("/Setting/Edit_User.aspx")
-            Assert.Equal(Browser.AdminKey, Browser.Attr(Tag(b, "TxtPass"), "value"))
+            Assert.Equal(Browser.AdminKey, Browser.Attr(b.Input("TxtPass"), "value"))
             b.Post("TxtPass", "nueva1", "CmdGuardar", "GUARDAR")
             Assert.Equal("/Control/Default.aspx", b.Url.AbsolutePath)
             Assert.Equal("/Control/Default.aspx", Login(Browser.AdminName, "nueva1").Url.AbsolutePath)
@@ -41,20 +37,20 @@ Public Class UserTests
     <Fact>
     Public Sub UserWithoutCircuitosRightClicksCircuitsInVain()
         Dim b = Browser.LoggedIn()
-        Dim log = Path.Combine(Browser.DataFolder, "C:\Users\Public\Documents\log\log " & Date.Now.ToString("dd-MM-yyyy") & ".txt")
+        Dim log = Browser.LogFile(Date.Now)
         Try
             b.Open("/Setting/Usuarios.aspx")
             b.Choose("DrpUsers", Browser.AdminName)
-            Assert.Equal(Browser.AdminName, Browser.Attr(Tag(b, "TxtNombre"), "value"))
-            Assert.Equal(Browser.AdminKey, Browser.Attr(Tag(b, "TxtKey"), "value"))
+            Assert.Equal(Browser.AdminName, Browser.Attr(b.Input("TxtNombre"), "value"))
+            Assert.Equal(Browser.AdminKey, Browser.Attr(b.Input("TxtKey"), "value"))
             b.Post("ChkCircuito", Nothing, "CmdSave.x", "5", "CmdSave.y", "5")
             Assert.Equal("/Setting/Default.aspx", b.Url.AbsolutePath)
 
             b.Open("/Control/Circuitos.aspx")
-            Dim tile = Tag(b, "Circuito1$Cmd")
+            Dim tile = b.Input("Circuito1$Cmd")
             Dim before = If(File.Exists(log), File.ReadAllText(log), "")
             b.ClickImage("Circuito1$Cmd")
-            Assert.Equal(tile, Tag(b, "Circuito1$Cmd"))
+            Assert.Equal(tile, b.Input("Circuito1$Cmd"))
             Assert.Equal(before, If(File.Exists(log), File.ReadAllText(log), ""))
 
             b.Open("/Setting/Usuarios.aspx")
@@ -71,7 +67,7 @@ Public Class UserTests
     Public Sub NewUserBeyondTheLicenceCapShowsTheNoMoreUsersMessage()
         Dim b = Browser.LoggedIn()
         b.Open("/Setting/Usuarios.aspx")
-        Assert.Contains("NewUser.aspx", Tag(b, "CmdNew"))
+        Assert.Contains("NewUser.aspx", b.Input("CmdNew"))
         b.Open("/Setting/NewUser.aspx")
         Assert.Equal("/Setting/Informacion.aspx", b.Url.AbsolutePath)
         Assert.Contains("Su cuenta no permite mas usuarios.", b.Text())
