@@ -2,7 +2,7 @@
 <asp:Content runat="server" ContentPlaceHolderID="MainContent">
     <asp:MultiView ID="MultiHead" runat="server" ActiveViewIndex="0">
         <asp:View ID="ViewBoton" runat="server">
-            <asp:ImageButton ID="CmdNew" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Nuevo" /> <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Guardar" />
+            <asp:ImageButton ID="CmdNew" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Nuevo" /> Nuevo <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Guardar" /> Guardar
             <h2><asp:Literal ID="LblDia" runat="server" /></h2>
         </asp:View>
         <asp:View ID="ViewTitle" runat="server"><h2><asp:Literal ID="LblTitle" runat="server" /></h2></asp:View>

@@ -1,6 +1,6 @@
 <%@ Page Title="Habilitar horarios" Language="C#" MasterPageFile="~/SiteMaster.Master" AutoEventWireup="false" CodeBehind="EnableHorarios.aspx.vb" Inherits="WebApp.EnableHorarios" %>
 <asp:Content runat="server" ContentPlaceHolderID="MainContent">
-    <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Guardar" />
+    <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Guardar" /> Guardar
     <asp:DropDownList ID="DrpCentrales" runat="server" AutoPostBack="true" />
     <asp:DropDownList ID="DrpSistemas" runat="server" AutoPostBack="true">
         <asp:ListItem>Todos</asp:ListItem>

@@ -2,7 +2,7 @@
 <asp:Content runat="server" ContentPlaceHolderID="MainContent">
     <asp:MultiView ID="MultViewTop" runat="server" ActiveViewIndex="0">
         <asp:View ID="View1" runat="server">
-            <asp:ImageButton ID="CmdNew" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Nuevo" /> <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Guardar" />
+            <asp:ImageButton ID="CmdNew" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Nuevo" /> Nuevo <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Guardar" /> Guardar
             <asp:DropDownList ID="DrpEquipos" runat="server" AutoPostBack="true">
                 <asp:ListItem Value="-1">Todos los tipos</asp:ListItem>
                 <asp:ListItem Value="0">Alumbrado</asp:ListItem>
@@ -254,11 +254,11 @@
             <asp:TextBox ID="TxtHora" runat="server" />
             <ajaxToolkit:MaskedEditExtender ID="TxtHora_MkEExt" runat="server" TargetControlID="TxtHora" Mask="99:99" MaskType="Time" />
             <asp:Literal ID="LblErrorHora" runat="server" Visible="false" Text="Hora incorrecta" />
-            <asp:ImageButton ID="CmdOkHour" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> <asp:ImageButton ID="CmdBacklHour" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" />
+            <asp:ImageButton ID="CmdOkHour" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> Aceptar <asp:ImageButton ID="CmdBacklHour" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" /> Volver
         </asp:View>
         <asp:View ID="ViewEditEtapas" runat="server">
             <asp:DropDownList ID="DrpValoresEtapas" runat="server" />
-            <asp:ImageButton ID="CmdBackEtapas" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" /> <asp:ImageButton ID="CmdOkEtapas" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" />
+            <asp:ImageButton ID="CmdBackEtapas" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" /> Volver <asp:ImageButton ID="CmdOkEtapas" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> Aceptar
         </asp:View>
         <asp:View ID="ViewRGB" runat="server">
             <asp:Button ID="Cmd1" runat="server" Text="1" />
@@ -296,11 +296,11 @@
         <asp:View ID="ViewEditBarra" runat="server">
             <asp:TextBox ID="TxtBarra" runat="server" />
             <ajaxToolkit:SliderExtender ID="TxtBarra_SliderExtender" runat="server" TargetControlID="TxtBarra" Minimum="0" Maximum="100" />
-            <asp:ImageButton ID="CmdUpBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Subir" /> <asp:ImageButton ID="CmdDownBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Bajar" /> <asp:ImageButton ID="CmdOkBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> <asp:ImageButton ID="CmdBackBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" />
+            <asp:ImageButton ID="CmdUpBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Subir" /> Subir <asp:ImageButton ID="CmdDownBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Bajar" /> Bajar <asp:ImageButton ID="CmdOkBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> Aceptar <asp:ImageButton ID="CmdBackBarra" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" /> Volver
         </asp:View>
         <asp:View ID="ViewEditValor" runat="server">
             <asp:TextBox ID="TxtValor" runat="server" />
-            <asp:ImageButton ID="CmdOkValor" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> <asp:ImageButton ID="CmdBackValor" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" />
+            <asp:ImageButton ID="CmdOkValor" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Aceptar" /> Aceptar <asp:ImageButton ID="CmdBackValor" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Volver" /> Volver
         </asp:View>
         <asp:View ID="ViewConfirmar" runat="server">
             <uc:CtrHorario ID="CtrHorConfirmacion" runat="server" />

@@ -1,7 +1,7 @@
 <%@ Page Title="Usuarios" Language="C#" MasterPageFile="~/SiteMaster.Master" AutoEventWireup="false" CodeBehind="Usuarios.aspx.vb" Inherits="WebApp.Usuarios" %>
 <asp:Content runat="server" ContentPlaceHolderID="MainContent">
     <p>
-        <asp:ImageButton ID="CmdNew" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Nuevo usuario" PostBackUrl="~/Setting/NewUser.aspx" />
+        <asp:ImageButton ID="CmdNew" runat="server" ImageUrl="~/Img/menu.png" AlternateText="Nuevo usuario" PostBackUrl="~/Setting/NewUser.aspx" /> Nuevo usuario
         <asp:ImageButton ID="CmdSave" runat="server" ImageUrl="~/Img/save.png" AlternateText="Guardar" />
     </p>
     <p><asp:DropDownList ID="DrpUsers" runat="server" AutoPostBack="true" /></p>

@@ -133,7 +133,6 @@ Namespace ExControlLib
         End Function
 
         Function UserExist(Nombre As String, Key As String, ByRef Usuario As ClsUser) As Boolean
-            If String.IsNullOrEmpty(Nombre) OrElse String.IsNullOrEmpty(Key) Then Return False
             SyncLock Cerrojo
                 For Each u In Usuarios
                     If String.Equals(u.Nombre, Nombre, StringComparison.Ordinal) AndAlso String.Equals(u.key, Key, StringComparison.Ordinal) Then

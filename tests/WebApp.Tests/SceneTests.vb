@@ -2,7 +2,7 @@
 ' Scenes of the sample installation: 0 Cine (controller 0: 0,0,0,250,5, rest 250), 3 Dormir (controller 1: 0,0,250,0).
 Public Class SceneTests
 
-    ' Tile n of the open scene editor: its image and its text (name and shown value).
+    ' Tile n of the open scene editor: its image and its text (name and shown value; the Quitar label left out).
     Private Shared Function Tile(b As Browser, n As Integer) As String
         Dim i = b.Html.IndexOf("$Circuito_Value" & n & "$Cmd""")
         Dim j = b.Html.IndexOf("$Circuito_Value" & (n + 1) & "$Cmd""", i)
@@ -10,7 +10,7 @@ Public Class SceneTests
         i = b.Html.LastIndexOf("<input", i)
         Dim seg = b.Html.Substring(i, b.Html.LastIndexOf("<", j) - i)
         Dim img = Browser.Attr(Regex.Match(seg, "<input[^>]*>").Value, "src")
-        seg = seg.Substring(seg.IndexOf(">") + 1)
+        seg = seg.Substring(seg.IndexOf(">") + 1).Replace(" Quitar", "")
         Return img & " " & Regex.Replace(System.Net.WebUtility.HtmlDecode(Regex.Replace(seg, "<[^>]+>", " ")), "\s+", " ").Trim()
     End Function
 
