@@ -27,7 +27,7 @@ Public Class AirZoneLt
         Dim value As String = InstAirZone.Registros(Zona * 256 + 3) / 10 & "º"
         If value <> LblValue.Text Then
             LblValue.Text = value
-            UpImg.Update()
+            UpValue.Update()
         End If
 
         Dim EstadoA As String
