@@ -23,7 +23,9 @@ Public Class Alarma
                 Exit Sub
             Else
 
-                If Not IsNumeric(Central) Or Not IsNumeric(Id_string) Then
+                Dim CentralByte As Byte
+                Dim IdByte As Byte
+                If Not Byte.TryParse(Central, CentralByte) Or Not Byte.TryParse(Id_string, IdByte) Then
                     Response.Redirect(Ret)
                     Exit Sub
                 End If
