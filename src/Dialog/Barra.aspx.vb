@@ -25,7 +25,7 @@ Public Class Barra
             Else
 
 
-                If Not IsNumeric(Central) Or Not IsNumeric(Id_string) Then
+                If Not IsNumeric(Central) OrElse Not IsNumeric(Id_string) OrElse CDbl(Central) < 0 OrElse CDbl(Central) > 255 OrElse CDbl(Id_string) < 0 OrElse CDbl(Id_string) > 255 Then
                     Response.Redirect(Ret)
                     Exit Sub
                 End If
