@@ -38,7 +38,7 @@ Public Class Data_Time
             Next
         End If
         If Not Me.Page.IsPostBack Then
-            For n = 0 To Inst.Centrales.Count - 1
+            For n = 0 To Math.Min(Inst.Centrales.Count, Me.Ctr.Count) - 1
                 Me.Ctr(n).Index = n
                 Dim M As SiteMaster = Master
                 Me.Ctr(n).Text = Inst.Centrales(n).Nombre & "<br/>" & M.ReadDate(n)
