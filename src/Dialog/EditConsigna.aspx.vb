@@ -60,7 +60,13 @@ Public Class EditConsigna
 
         If IsNumeric(TxtValor.Text) Then
             ' Narrowing to Short throws OverflowException for numbers outside its range.
-            Dim val As Short = CType(TxtValor.Text, Integer)
+            ' Such a value stays in the box and nothing is saved.
+            Dim val As Short
+            Try
+                val = CType(TxtValor.Text, Integer)
+            Catch ex As OverflowException
+                Exit Sub
+            End Try
             ' Both limits are inclusive. A value outside them stays in the box and nothing is
             ' saved.
             If val >= Item.Minimo And val <= Item.Maximo Then

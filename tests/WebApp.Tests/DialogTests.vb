@@ -188,6 +188,7 @@ Public Class DialogTests
             Dim m = Mark()
             ClickImage(b, "CmdSave", "TxtValor", "31")
             ClickImage(b, "CmdSave", "TxtValor", "14")
+            ClickImage(b, "CmdSave", "TxtValor", "40000")
             Assert.Equal("/Dialog/EditConsigna.aspx", b.Url.AbsolutePath)
             ClickImage(b, "CmdSave", "TxtValor", "abc")
             Assert.Equal("21", b.ValueOf("TxtValor"))
