@@ -69,6 +69,9 @@ Public Class Edit_Setpoint
 
         If IsNumeric(Sval) Then
             Dim NV As Double = Convert.ToDouble(Sval)
+            If NV > 30 Then
+                NV = 30
+            End If
             Valor = CInt(NV * 10)
 
             Dim paso As Integer = CInt(NV)
