@@ -31,6 +31,14 @@ Public Class Edit_Velocidad
                 HttpContext.Current.Response.Redirect("~/Default.aspx")
             End If
         Else
+            If Not (TypeOf (Session("Usuario")) Is ClsUser) Then
+                HttpContext.Current.Response.Redirect("~/Default.aspx")
+                Return
+            End If
+            If Not CType(Session("Usuario"), ClsUser).Circuitos Then
+                HttpContext.Current.Response.Redirect("~/Control/Default.aspx")
+                Return
+            End If
             'Cargo Los Parametros Grabados en la ViewState
             ob = ViewState("Zona")
             CargarZona(ob)
