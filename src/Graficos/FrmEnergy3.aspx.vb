@@ -87,7 +87,7 @@ Partial Public Class FrmEnergy3
         Else
             Chart1.Series(n).XValueType = ChartValueType.DateTime
         End If
-        Chart1.Legends.Add(New Legend(n))
+        If Chart1.Legends.FindByName(n) Is Nothing Then Chart1.Legends.Add(New Legend(n))
         ' This must match the name of the chart area defined on the chart.
         Chart1.Legends(n).DockedToChartArea = "ChartArea1"
         Chart1.Series(n).Legend = n
