@@ -12,18 +12,17 @@ Public Class General
             HttpContext.Current.Response.Redirect("~/Setting/Informacion.aspx?t1=" & Ltext1 & "&t2=" & Ltext2)
             Return
         End If
-        If Not Page.IsPostBack Then
-            If TypeOf (Session("Usuario")) Is ClsUser Then
-                Dim myUser As ClsUser = CType(Session("Usuario"), ClsUser)
-                If Not myUser.Circuitos Then
-                    HttpContext.Current.Response.Redirect("~/Control/Default.aspx")
-                    Return
-                End If
-            Else
-                HttpContext.Current.Response.Redirect("~/Default.aspx")
+        If TypeOf (Session("Usuario")) Is ClsUser Then
+            Dim myUser As ClsUser = CType(Session("Usuario"), ClsUser)
+            If Not myUser.Circuitos Then
+                HttpContext.Current.Response.Redirect("~/Control/Default.aspx")
                 Return
             End If
-
+        Else
+            HttpContext.Current.Response.Redirect("~/Default.aspx")
+            Return
+        End If
+        If Not Page.IsPostBack Then
             Dim byt As Byte() = System.BitConverter.GetBytes(InstAirZone.Registros(0))
             DrpModo.SelectedValue = byt(0).ToString
             DrpVelocidad.SelectedValue = byt(1).ToString
