@@ -330,8 +330,10 @@ Partial Public Class Maniobras_Reloj
         'Comprobar que en la central hay huecos para programar
         Dim CtrNum As Byte = ViewState("Central")
         Dim Hr As Integer
-        ' Counts every stored entry for this central. Once the count passes 11, the error view is
-        ' shown instead of continuing.
+        Dim Hsel As Object = ViewState("HorarioSelect")
+        If IsNumeric(Hsel) AndAlso Tabla.Horarios(CInt(Hsel)).Central = CtrNum Then Hr = -1
+        ' Counts the stored entries for this central, leaving out the entry being edited. Once the
+        ' count passes 11, the error view is shown instead of continuing.
         For Each Hor In Tabla.Horarios
             If Hor.Central = CtrNum Then
                 Hr += 1
@@ -893,12 +895,13 @@ Partial Public Class Maniobras_Reloj
                         ViewState("Hora") = Horas
                         ViewState("Minute") = Minutos
                         MultiViewBody.SetActiveView(ViewConfirmar)
+                        Exit Sub
                     End If
                 End If
             End If
 
         End If
-        ' Runs on every path, including after a valid time.
+        ' Runs only when the time was not accepted.
         LblErrorHora.Visible = True
     End Sub
 #End Region
@@ -911,7 +914,7 @@ Partial Public Class Maniobras_Reloj
     End Sub
 
     Protected Sub CmdOkBarra_Click(sender As Object, e As ImageClickEventArgs) Handles CmdOkBarra.Click
-        If IsNumeric(Me.TxtBarra.Text) Then
+        If IsNumeric(Me.TxtBarra.Text) AndAlso CDbl(Me.TxtBarra.Text) >= 0 AndAlso CDbl(Me.TxtBarra.Text) <= 100 Then
             Dim val As Byte = 100 - CInt(TxtBarra.Text)
             ViewState("Value") = val
             MultiViewBody.SetActiveView(ViewEditHour)

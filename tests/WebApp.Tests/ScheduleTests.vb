@@ -134,6 +134,12 @@ Public Class ScheduleTests
         b.Click("CmdErrorOk")
         b.Choose("DrpSistemas", "Todos los equipos")
         Assert.Equal(13, Entries(b).Count)
+        b.ClickImage("CtrHorario1$Cmd")
+        b.ClickImage("ListEdit$Cmd")
+        b.Post("TxtHora", "09:30", "CmdOkHour.x", "5", "CmdOkHour.y", "5")
+        b.Click("CmdConfirmar")
+        Assert.Equal("09:30 Cine Activar", Entries(b)(0))
+        Assert.Equal(13, Entries(b).Count)
     End Sub
 
     <Theory>
