@@ -643,6 +643,7 @@ Public Class Horarios
                         ViewState("Hora") = Hour
                         ViewState("Minute") = Min
                         MultiViewBody.SetActiveView(ViewConfirmar)
+                        Exit Sub
                     End If
                 End If
             End If
@@ -656,7 +657,7 @@ Public Class Horarios
     End Sub
 
     Protected Sub CmdOkBarra_Click(sender As Object, e As ImageClickEventArgs) Handles CmdOkBarra.Click
-        If IsNumeric(TxtBarra.Text) Then
+        If IsNumeric(TxtBarra.Text) AndAlso CDbl(TxtBarra.Text) >= 0 AndAlso CDbl(TxtBarra.Text) <= 100 Then
             Dim Value As Byte = 100 - CInt(TxtBarra.Text)
             ViewState("Value") = Value
             MultiViewBody.SetActiveView(ViewEditHour)
