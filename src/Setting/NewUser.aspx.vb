@@ -67,7 +67,6 @@ Public Class NewUser
         user.Pantalla9 = False
         user.Pantalla10 = False
 
-        Session("Usuario") = user
         Inst.Usuarios.Add(user)
         Inst.GuardarUsuarios()
         Response.Redirect("~/Setting/Default.aspx")
