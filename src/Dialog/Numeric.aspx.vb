@@ -99,7 +99,7 @@ Public Class Numeric
                     ' Air temperature is accepted from 15.0 to 32.0 and stored as tenths above 15.
                     ' For example, 21.5 becomes 215 − 150 = 65, and 32.0 becomes 170.
                     If valin < 32.1 And valin > 14.90000000000001 Then
-                        val = CByte(valin * 10 - 150)
+                        val = CByte(Math.Max(0.0, valin * 10 - 150))
                     Else
                         TxtValor.Text = cto.ValueText
                         Exit Sub

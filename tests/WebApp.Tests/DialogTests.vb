@@ -44,6 +44,9 @@ Public Class DialogTests
             ClickImage(b, "CmdSave", "TxtValor", "22.5")
             Assert.Equal(Circuitos, b.Url.AbsolutePath)
             Assert.Contains("Circuito Termostato Salon = 75", Since(m))
+            Circuit(b, 8)
+            ClickImage(b, "CmdSave", "TxtValor", "14.92")
+            Assert.Contains("Circuito Termostato Salon = 0", Since(m))
         Finally
             Circuit(b, 8)
             ClickImage(b, "CmdSave", "TxtValor", "21,5")
