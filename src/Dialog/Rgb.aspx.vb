@@ -25,7 +25,7 @@ Public Class Rgb
                 Response.Redirect(Ret)
                 Exit Sub
             End If
-            If Not IsNumeric(c) Or Not IsNumeric(i) Then
+            If Not IsNumeric(c) OrElse Not IsNumeric(i) OrElse Math.Round(CDbl(c)) < 0 OrElse Math.Round(CDbl(c)) > 255 OrElse Math.Round(CDbl(i)) < 0 OrElse Math.Round(CDbl(i)) > 255 Then
                 Response.Redirect(Ret)
                 Exit Sub
             End If
