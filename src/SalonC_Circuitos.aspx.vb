@@ -23,9 +23,9 @@ Public Class Example_Circuitos
     End Sub
 
     Protected Sub CmdGuardar_Click(sender As Object, e As EventArgs) Handles CmdGuardar.Click
-        ' IsNumeric accepts decimals, which CByte rounds. Values outside 0 to 255 make CByte
-        ' throw, and non-numeric text saves nothing.
-        If IsNumeric(TxtValor.Text) Then
+        ' IsNumeric accepts decimals, which CByte rounds. Values outside 0 to 255, like
+        ' non-numeric text, save nothing.
+        If IsNumeric(TxtValor.Text) AndAlso Math.Round(CDbl(TxtValor.Text)) >= 0 AndAlso Math.Round(CDbl(TxtValor.Text)) <= 255 Then
             Inst.SetCircuit(CByte(TxtValor.Text), 0, CByte(DrpCircuitos.SelectedIndex))
         Else
 

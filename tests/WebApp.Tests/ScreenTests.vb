@@ -141,6 +141,7 @@ Public Class ScreenTests
             Assert.Contains("Circuito Nivel Deposito = 77", LogOf(Sub() b.Post("TxtValor", "77", "CmdGuardar", "Guardar")))
             Assert.Equal("77", b.ValueOf("TxtValor"))
             Assert.Equal("", LogOf(Sub() b.Post("TxtValor", "setenta", "CmdGuardar", "Guardar")))
+            Assert.Equal("", LogOf(Sub() b.Post("TxtValor", "300", "CmdGuardar", "Guardar")))
             Assert.Equal("77", b.ValueOf("TxtValor"))
         Finally
             SetCircuit("Nivel Deposito", 50)
