@@ -125,7 +125,7 @@ Public Class Usuarios
                     ' Items are added in the same order as Inst.Usuarios, since the list position
                     ' is used as the index into that collection.
                     For Each NewUser As ExControlLib.ClsUser In ExControlLib.Inst.Usuarios
-                        DrpUsers.Items.Add(NewUser.Nombre)
+                        DrpUsers.Items.Add(New ListItem(NewUser.Nombre, DrpUsers.Items.Count.ToString()))
                     Next
 
                     CargaDatos()

@@ -40,7 +40,7 @@ Public Class UserTests
         Dim log = Browser.LogFile(Date.Now)
         Try
             b.Open("/Setting/Usuarios.aspx")
-            b.Choose("DrpUsers", Browser.AdminName)
+            b.Choose("DrpUsers", "0")
             Assert.Equal(Browser.AdminName, Browser.Attr(b.Input("TxtNombre"), "value"))
             Assert.Equal(Browser.AdminKey, Browser.Attr(b.Input("TxtKey"), "value"))
             b.Post("ChkCircuito", Nothing, "CmdSave.x", "5", "CmdSave.y", "5")
