@@ -50,7 +50,7 @@ Public Class Zona
             Response.Redirect("~/AirZone/Default.aspx")
         Else
 
-            If IsNumeric(ob) Then
+            If IsNumeric(ob) AndAlso Math.Round(CDbl(ob)) >= 0 AndAlso Math.Round(CDbl(ob)) <= Byte.MaxValue Then
                 f = CType(ob, Integer)
             Else
                 Response.Redirect("~/AirZone/Default.aspx")
