@@ -29,7 +29,8 @@ Public Class tercios
             End If
 
 
-            If Not IsNumeric(Central) Or Not IsNumeric(Index) Then
+            Dim Num As Byte
+            If Not Byte.TryParse(Central, Num) Or Not Byte.TryParse(Index, Num) Then
                 Response.Redirect(Ret)
                 Exit Sub
             End If
