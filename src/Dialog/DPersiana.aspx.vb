@@ -22,7 +22,8 @@ Public Class DPersiana1
             If IsNothing(Central) Or IsNothing(Persiana) Then
                 Response.Redirect(Ret)
             Else
-                If Not IsNumeric(Central) Or Not IsNumeric(Persiana) Then
+                Dim Num As Byte
+                If Not Byte.TryParse(Central, Num) Or Not Byte.TryParse(Persiana, Num) Then
                     Response.Redirect(Ret)
                 Else
                     ' Click handlers read the circuit from ViewState, since the query string is

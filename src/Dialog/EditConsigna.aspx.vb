@@ -24,7 +24,8 @@ Public Class EditConsigna
                 Response.Redirect(Ret)
                 Exit Sub
             Else
-                If Not IsNumeric(SCentral) Or Not IsNumeric(SIndex) Then
+                Dim Num As Byte
+                If Not Byte.TryParse(SCentral, Num) Or Not Byte.TryParse(SIndex, Num) Then
                     Response.Redirect(Ret)
                     Exit Sub
                 End If

@@ -22,7 +22,8 @@ Public Class Numeric
                 Exit Sub
             Else
                 '------------------------
-                If Not IsNumeric(CentralS) Or Not IsNumeric(IndexS) Then
+                Dim Num As Byte
+                If Not Byte.TryParse(CentralS, Num) Or Not Byte.TryParse(IndexS, Num) Then
                     Response.Redirect(Ret)
                     Exit Sub
                 Else

@@ -20,7 +20,8 @@ Public Class Scene1
                 If IsNothing(cctr) Or IsNothing(cesc) Then
                     Response.Redirect(Ret)
                 Else
-                    If Not IsNumeric(cctr) Or Not IsNumeric(cesc) Then
+                    Dim Num As Byte
+                    If Not Byte.TryParse(cctr, Num) Or Not Byte.TryParse(cesc, Num) Then
                         Response.Redirect(Ret)
                     Else
 

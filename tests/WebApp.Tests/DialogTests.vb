@@ -245,7 +245,9 @@ Public Class DialogTests
         Assert.Equal("/Control/Default.aspx", b.Url.AbsolutePath)
         Circuit(b, 4)
         For Each url In {"/Dialog/Numeric.aspx?ct=0&id=99", "/Dialog/Numeric.aspx?ct=0&id=0", "/Dialog/tercios.aspx?ct=0&id=4",
-                         "/Dialog/Alarma.aspx?ct=1&id=1", "/Dialog/EditConsigna.aspx?ct=x&id=0"}
+                         "/Dialog/Alarma.aspx?ct=1&id=1", "/Dialog/EditConsigna.aspx?ct=x&id=0", "/Dialog/Alarma.aspx?ct=0&id=256",
+                         "/Dialog/Barra.aspx?ct=0&id=300", "/Dialog/Rgb.aspx?ct=-1&id=4", "/Dialog/tercios.aspx?ct=0&id=999",
+                         "/Dialog/EditConsigna.aspx?ct=0&id=256", "/Dialog/Numeric.aspx?ct=256&id=0", "/Dialog/DPersiana.aspx?ct=0&id=300"}
             b.Open(url)
             Assert.Equal(Circuitos, b.Url.AbsolutePath)
         Next
