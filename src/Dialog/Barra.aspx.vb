@@ -86,9 +86,9 @@ Public Class Barra
     End Sub
 
     Protected Sub CmdSave_Click(sender As Object, e As ImageClickEventArgs) Handles CmdSave.Click
-        ' Converted back by the same inversion, so slider 70 sets level 30. Non-numeric text sends
-        ' nothing and leaves the page open.
-        If IsNumeric(TxtValue.Text) Then SetCircuit(CByte(100 - CInt(TxtValue.Text)))
+        ' Converted back by the same inversion, so slider 70 sets level 30. Non-numeric text or a
+        ' value outside 0 to 100 sends nothing and leaves the page open.
+        If IsNumeric(TxtValue.Text) AndAlso CDbl(TxtValue.Text) >= 0 AndAlso CDbl(TxtValue.Text) <= 100 Then SetCircuit(CByte(100 - CInt(TxtValue.Text)))
     End Sub
 
 End Class

@@ -74,9 +74,9 @@ Public Class DPersiana1
     End Sub
 
     Protected Sub CmdSave_Click(sender As Object, e As ImageClickEventArgs) Handles CmdSave.Click
-        If IsNumeric(TxtValue.Text) Then
-            ' Converts the slider back to a position: slider 70 sends 30. The result must fit in
-            ' Byte, or the conversion throws OverflowException.
+        If IsNumeric(TxtValue.Text) AndAlso CDbl(TxtValue.Text) >= 0 AndAlso CDbl(TxtValue.Text) <= 100 Then
+            ' Converts the slider back to a position: slider 70 sends 30. Values outside 0 to 100
+            ' send nothing.
             Dim val As Byte = 100 - CType(TxtValue.Text, Integer)
             SetCircuit(val)
         End If

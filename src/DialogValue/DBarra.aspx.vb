@@ -61,7 +61,7 @@ Public Class DBarra
     End Sub
 
     Protected Sub CmdSave_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles CmdSave.Click
-        If IsNumeric(TxtValue.Text) Then
+        If IsNumeric(TxtValue.Text) AndAlso CDbl(TxtValue.Text) >= 0 AndAlso CDbl(TxtValue.Text) <= 100 Then
             Dim val As Byte = CByte(100 - CInt(TxtValue.Text))
             NewValue(val)
         End If
