@@ -70,7 +70,7 @@ Public Class DNumeric
                     End If
                 Case ClsCircuito.TiposCircuitos.Temperatura
                     If Value < 32.1 And Value > 14.90000000000001 Then
-                        val = CByte(Value * 10 - 150)
+                        val = CByte(Math.Max(0.0, Value * 10 - 150))
                     Else
                         TxtValor.Text = Ci.ValueText
                         Exit Sub

@@ -704,7 +704,7 @@ Public Class Horarios
                     End If
                 Case TiposCircuitos.SpinPointTempAmb
                     If Value < 32.1 And Value > 14.90000000000001 Then
-                        Value2 = Value * 10 - 150
+                        Value2 = Math.Max(0.0, Value * 10 - 150)
                     Else
                         TxtValor.Text = Cir.ValueText
                         Exit Sub

@@ -962,7 +962,7 @@ Partial Public Class Maniobras_Reloj
                     If range < 32.1 And range > 14.90000000000001 Then
                         ' Maps 15.0 to 32.0 onto 0 to 170 in tenths. For example, 21.5 gives 215 -
                         ' 150 = 65.
-                        mvalor = range * 10 - 150
+                        mvalor = Math.Max(0.0, range * 10 - 150)
                     Else
                         TxtValor.Text = Device.ValueText()
                         Exit Sub
