@@ -256,6 +256,8 @@ Public Class Horarios
             Return False
         End If
         Dim cls As Byte = CType(ViewState("Central"), Byte)
+        Dim Hsel As Object = ViewState("HorarioSelect")
+        If IsNumeric(Hsel) AndAlso Tabla.Horarios(CInt(Hsel)).Central = cls Then Cont = -1
         For Each Horario As Horario In Tabla.Horarios
             If Horario.Central = cls Then
                 Cont += 1
