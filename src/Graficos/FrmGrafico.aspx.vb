@@ -81,6 +81,7 @@ Public Class FrmGrafico
 
     Private Function PGrafico() As Boolean
         Try
+            Chart1.Series.Clear()
             Dim ruta As String = "C:\inetpub\wwwroot\historicos\"
 
             Dim Dt As Date
@@ -153,7 +154,7 @@ Public Class FrmGrafico
                                                 Chart1.Series(N).XValueType = ChartValueType.DateTime
                                             End If
 
-                                            Chart1.Legends.Add(New Legend(N))
+                                            If Chart1.Legends.FindByName(N) Is Nothing Then Chart1.Legends.Add(New Legend(N))
                                             Chart1.Legends(N).DockedToChartArea = "ChartArea1"
 
                                             Chart1.Series(N).Legend = N
