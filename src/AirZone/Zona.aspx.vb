@@ -38,6 +38,14 @@ Public Class Zona
             End If
 
         Else
+            If Not (TypeOf Session("Usuario") Is ClsUser) Then
+                Response.Redirect("~/Default.aspx")
+                Return
+            End If
+            If Not CType(Session("Usuario"), ClsUser).Circuitos Then
+                Response.Redirect("~/Control/Default.aspx")
+                Return
+            End If
             Dim x As Object = Me.ViewState("Zona")
             CargarZona(x)
         End If
