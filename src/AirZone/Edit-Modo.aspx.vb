@@ -38,7 +38,7 @@ Public Class Edit_Modo
         If IsNothing(obje) Then
             Response.Redirect("~/AirZone/Default.aspx")
         End If
-        If IsNumeric(obje) Then
+        If IsNumeric(obje) AndAlso Math.Round(CDbl(obje)) >= 0 AndAlso Math.Round(CDbl(obje)) <= Byte.MaxValue Then
             Zona = CType(obje, Integer)
         Else
             Response.Redirect("~/AirZone/Default.aspx")

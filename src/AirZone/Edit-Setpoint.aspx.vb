@@ -46,7 +46,7 @@ Public Class Edit_Setpoint
             Response.Redirect("~/AirZone/Default.aspx")
         End If
 
-        If IsNumeric(obje) Then
+        If IsNumeric(obje) AndAlso Math.Round(CDbl(obje)) >= 0 AndAlso Math.Round(CDbl(obje)) <= Byte.MaxValue Then
             Zona = CType(obje, Integer)
         Else
             Response.Redirect("~/AirZone/Default.aspx")

@@ -50,7 +50,7 @@ Public Class Edit_Velocidad
             HttpContext.Current.Response.Redirect("~/AirZone/Default.aspx")
             Return
         Else
-            If IsNumeric(ob) Then
+            If IsNumeric(ob) AndAlso Math.Round(CDbl(ob)) >= 0 AndAlso Math.Round(CDbl(ob)) <= Byte.MaxValue Then
                 Zona = CType(ob, Integer)
             Else
                 HttpContext.Current.Response.Redirect("~/AirZone/Default.aspx")
