@@ -216,7 +216,7 @@ Public Class ScheduleTests
     Public Sub ClocksShowAndSynchronise()
         Dim b = Browser.LoggedIn()
         Dim gap = Function()
-                      Dim t = Regex.Matches(b.Text(), "(Planta baja|Planta alta) \d\d/\d\d/\d{4} (\d\d:\d\d:\d\d)").Cast(Of Match)() _
+                      Dim t = Regex.Matches(b.Text(), "(Planta baja|Planta alta) \d\d/\d\d/\d{4} (\d{1,2}:\d\d:\d\d)").Cast(Of Match)() _
                           .Select(Function(m) TimeSpan.Parse(m.Groups(2).Value)).ToList()
                       Assert.Equal(2, t.Count)
                       Return Math.Round((t(0) - t(1)).TotalMinutes)
