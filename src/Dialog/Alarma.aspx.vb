@@ -23,9 +23,8 @@ Public Class Alarma
                 Exit Sub
             Else
 
-                Dim CentralByte As Byte
-                Dim IdByte As Byte
-                If Not Byte.TryParse(Central, CentralByte) Or Not Byte.TryParse(Id_string, IdByte) Then
+                Dim Num As Byte
+                If Not Byte.TryParse(Central, Num) Or Not Byte.TryParse(Id_string, Num) Then
                     Response.Redirect(Ret)
                     Exit Sub
                 End If
