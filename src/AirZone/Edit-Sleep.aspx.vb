@@ -18,27 +18,20 @@ Public Class Edit_Sleep
         End If
 
         Dim ob As Object
-        If Not Page.IsPostBack Then
-            If TypeOf (Session("Usuario")) Is ClsUser Then
-                If CType(Session("Usuario"), ClsUser).Circuitos Then
-                    ob = Request.QueryString("Id")
-                    CargarZona(ob)
-                    UpdateControles()
-                Else
-                    HttpContext.Current.Response.Redirect("~/Control/Default.aspx")
-                End If
-            Else
-                HttpContext.Current.Response.Redirect("~/Default.aspx")
-            End If
-        Else
-            If Not (TypeOf (Session("Usuario")) Is ClsUser) Then
-                HttpContext.Current.Response.Redirect("~/Default.aspx")
-                Return
-            End If
+        If TypeOf (Session("Usuario")) Is ClsUser Then
             If Not CType(Session("Usuario"), ClsUser).Circuitos Then
                 HttpContext.Current.Response.Redirect("~/Control/Default.aspx")
                 Return
             End If
+        Else
+            HttpContext.Current.Response.Redirect("~/Default.aspx")
+            Return
+        End If
+        If Not Page.IsPostBack Then
+            ob = Request.QueryString("Id")
+            CargarZona(ob)
+            UpdateControles()
+        Else
             'Cargo Los Parametros Grabados en la ViewState
             ob = ViewState("Zona")
             CargarZona(ob)

@@ -13,39 +13,29 @@ Public Class Zona
             Exit Sub
         End If
 
-        If Page.IsPostBack = False Then
-
-            If TypeOf Session("Usuario") Is ClsUser Then
-
-                If CType(Session("Usuario"), ClsUser).Circuitos Then
-                    Dim o As Object = Request.QueryString("Id")
-                    CargarZona(o)
-                    LblTitle.Text = "Airzone Nº" & f.ToString
-
-                    If f = 1 Then
-                        LnkModo.NavigateUrl = "~/AirZone/Edit-Modo.aspx?Id=1"
-                    End If
-
-                    LnkSleep.NavigateUrl = "~/AirZone/Edit-Sleep.aspx?Id=" & f.ToString
-                    LnkTemp.NavigateUrl = "~/AirZone/Edit-Setpoint.aspx?Id=" & f.ToString
-
-                Else
-                    Response.Redirect("~/Control/Default.aspx")
-                End If
-
-            Else
-                Response.Redirect("~/Default.aspx")
-            End If
-
-        Else
-            If Not (TypeOf Session("Usuario") Is ClsUser) Then
-                Response.Redirect("~/Default.aspx")
-                Return
-            End If
+        If TypeOf Session("Usuario") Is ClsUser Then
             If Not CType(Session("Usuario"), ClsUser).Circuitos Then
                 Response.Redirect("~/Control/Default.aspx")
                 Return
             End If
+        Else
+            Response.Redirect("~/Default.aspx")
+            Return
+        End If
+
+        If Page.IsPostBack = False Then
+            Dim o As Object = Request.QueryString("Id")
+            CargarZona(o)
+            LblTitle.Text = "Airzone Nº" & f.ToString
+
+            If f = 1 Then
+                LnkModo.NavigateUrl = "~/AirZone/Edit-Modo.aspx?Id=1"
+            End If
+
+            LnkSleep.NavigateUrl = "~/AirZone/Edit-Sleep.aspx?Id=" & f.ToString
+            LnkTemp.NavigateUrl = "~/AirZone/Edit-Setpoint.aspx?Id=" & f.ToString
+
+        Else
             Dim x As Object = Me.ViewState("Zona")
             CargarZona(x)
         End If
