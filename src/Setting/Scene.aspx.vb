@@ -12,7 +12,7 @@ Public Class Scene1
                 End If
             End If
 
-            If Not IsNothing(Session("EsceneData")) Then
+            If Not IsNothing(Session("EsceneData")) AndAlso Request.QueryString("ctr") = CStr(DirectCast(Session("EsceneData"), SceneData).Central) AndAlso Request("ide") = CStr(DirectCast(Session("EsceneData"), SceneData).Index) Then
                 PaintData()
             Else
                 Dim cctr As String = Request.QueryString("ctr")

@@ -47,6 +47,21 @@ Public Class SceneTests
     End Sub
 
     <Fact>
+    Public Sub AnotherSceneChosenFromTheListAfterGoingBackOpensThatScene()
+        Dim b = Browser.LoggedIn()
+        b.Open("/Setting/Escenas.aspx")
+        Dim list = b.Html, listUrl = b.Url
+        b.ClickImage("List1$Cmd")
+        b.ClickImage("Circuito_Value1$Cmd")
+        ' The browser's Back shows the list again without loading it; then Dormir is chosen.
+        b.Html = list : b.Url = listUrl
+        b.ClickImage("List4$Cmd")
+        Assert.Equal("?ctr=1&ide=0", b.Url.Query)
+        Assert.Contains("Dormir", b.Text())
+        Assert.Contains("Luz Regulada Estudio", Tile(b, 3))
+    End Sub
+
+    <Fact>
     Public Sub ToggleAndRemoveChangeTheShownValuesAndCancelarKeepsTheStoredScene()
         Dim b = Editor(0, 0)
         Assert.Contains("off.png", Tile(b, 1))
